@@ -1,0 +1,10 @@
+namespace gregn6Lib
+{
+    using System.Runtime.InteropServices;
+
+    /// <summary>
+    /// Signature must mirror ChartDblClickSeries on the source interface exactly.
+    /// </summary>
+    [ComVisible(false)]
+    public delegate void _IGRDisplayViewerEvents_ChartDblClickSeriesEventHandler([In, MarshalAs(UnmanagedType.Interface)] IGRChart pSender, [In] int SeriesIndex, [In] int GroupIndex);
+}

@@ -1,0 +1,10 @@
+namespace gregn6Lib
+{
+    using System.Runtime.InteropServices;
+
+    /// <summary>
+    /// Handler for the print viewer's close button event, which has DispId 29.
+    /// </summary>
+    [ComVisible(false)]
+    public delegate void _IGRPrintViewerEvents_CloseButtonClickEventHandler();
+}

@@ -1,0 +1,13 @@
+''' <summary>
+''' Sealed, so this dialog cannot be subclassed.
+''' </summary>
+Public NotInheritable Class FrmAbout
+
+    ''' <summary>
+    ''' Closing is this dialog's only action; it returns no data.
+    ''' </summary>
+    Private Sub OKButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.Close()
+    End Sub
+
+End Class

@@ -1,0 +1,10 @@
+Public Class FrmDesign
+    Private Rpt As gregn6Lib.GridppReport
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+        Me.Close()
+    End Sub
+
+    Shared Sub New()
+        PriveRexSoft.Startup()
+    End Sub
+End Class

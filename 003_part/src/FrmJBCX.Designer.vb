@@ -1,0 +1,38 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FrmJBCX
+    Inherits System.Windows.Forms.Form
+
+    'Form 重写 Dispose，以清理组件列表。
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Windows 窗体设计器所必需的
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents dgvInfo As System.Windows.Forms.DataGridView
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents stsZT As System.Windows.Forms.StatusStrip
+    Friend WithEvents tslZT As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents dtpEnd As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents dtpBegin As System.Windows.Forms.DateTimePicker
+    Friend WithEvents btnAll As System.Windows.Forms.Button
+    Friend WithEvents btnClose As System.Windows.Forms.Button
+    Friend WithEvents btnCopy As System.Windows.Forms.Button
+    Friend WithEvents btnFind As System.Windows.Forms.Button
+    Friend WithEvents txtXM As System.Windows.Forms.TextBox
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents rdbXM As System.Windows.Forms.RadioButton
+    Friend WithEvents cboNJ As System.Windows.Forms.ComboBox
+    Friend WithEvents rdbNJ As System.Windows.Forms.RadioButton
+    Friend WithEvents cboBJ As System.Windows.Forms.ComboBox
+    Friend WithEvents rdbBJ As System.Windows.Forms.RadioButton
+End Class

@@ -1,0 +1,27 @@
+Option Explicit On
+Imports System.Data.SqlClient
+Imports 收费管理系统
+Imports PublicDll.DataGridViewPrint
+Imports PublicDll.ReportControl
+Imports PublicDll.PubControl
+Imports System.Data.OleDb
+Imports PublicDll.DataGridViewExcelImport
+
+
+Public Class FrmJFMX
+
+    Private dtLoad As DataTable
+    Private datatable1 As DataTable
+    Private dt2 As DataTable
+    Private dtVideo As DataTable
+
+    ''' <summary>
+    ''' Has no Handles clause, so it runs only if attached elsewhere with AddHandler.
+    ''' </summary>
+    Private Sub FrmJFMX_FormClosed(ByVal sender As Object, _
+      ByVal e As System.EventArgs)
+        Close()
+    End Sub
+
+
+End Class

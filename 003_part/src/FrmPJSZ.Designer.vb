@@ -1,0 +1,32 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FrmPJSZ
+    Inherits System.Windows.Forms.Form
+
+    'Form 重写 Dispose，以清理组件列表。
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Windows 窗体设计器所必需的
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents tsbDel As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbClose As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tslZT As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents dgvTemp As System.Windows.Forms.DataGridView
+    Friend WithEvents tsbSave As System.Windows.Forms.ToolStripButton
+    Friend WithEvents dgvInfo As System.Windows.Forms.DataGridView
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents tsbNew As System.Windows.Forms.ToolStripButton
+    Friend WithEvents timeInfo As System.Windows.Forms.Timer
+    Friend WithEvents Tools As System.Windows.Forms.ToolStrip
+    Friend WithEvents cboLB_C As System.Windows.Forms.ComboBox
+    Friend WithEvents cboNJ_C As System.Windows.Forms.ComboBox
+    Friend WithEvents txtFocus As System.Windows.Forms.TextBox
+    Friend WithEvents tsbVideo As System.Windows.Forms.ToolStripButton
+End Class

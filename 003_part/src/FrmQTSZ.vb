@@ -1,0 +1,8 @@
+Partial Public Class FrmQTSZ
+    ''' <summary>
+    ''' Closes this form; nothing entered is saved by this handler.
+    ''' </summary>
+    Private Sub btnClose_Click(ByVal sender As Object, ByVal e As EventArgs)
+        Me.Close()
+    End Sub
+End Class
