@@ -1,0 +1,66 @@
+Namespace My
+
+    ''' <summary>
+    ''' 程序的设置：数据库连接
+    ''' </summary>
+    Partial Friend NotInheritable Class MySettings
+        Inherits Global.System.Configuration.ApplicationSettingsBase
+
+        Private Shared defaultInstance As MySettings = CType(Global.System.Configuration.ApplicationSettingsBase.Synchronized(New MySettings()), MySettings)
+
+        Public Shared ReadOnly Property [Default]() As MySettings
+            Get
+                Return defaultInstance
+            End Get
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1,14330")> _
+        Public Property Server() As String
+            Get
+                Return CType(Me("Server"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Server") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("KGDB")> _
+        Public Property DataBase() As String
+            Get
+                Return CType(Me("DataBase"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("DataBase") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("sa")> _
+        Public Property UserID() As String
+            Get
+                Return CType(Me("UserID"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("UserID") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("")> _
+        Public Property Password() As String
+            Get
+                Return CType(Me("Password"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("Password") = value
+            End Set
+        End Property
+    End Class
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
+    Friend Module MySettingsProperty
+        Friend ReadOnly Property Settings() As MySettings
+            Get
+                Return MySettings.Default
+            End Get
+        End Property
+    End Module
+End Namespace

@@ -1,0 +1,21 @@
+// Finalize() that the event providers' Dispose calls.
+namespace grdes6Lib
+{
+    internal sealed partial class _IGRDesignerEvents_EventProvider
+    {
+        // Called by Dispose: unadvises every sink still connected and releases the connection point.
+        private void Finalize()
+        {
+            lock (this)
+            {
+                if (m_ConnectionPoint == null)
+                    return;
+                foreach (_IGRDesignerEvents_SinkHelper helper in m_aEventSinkHelpers)
+                    m_ConnectionPoint.Unadvise(helper.m_dwCookie);
+                System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
+                m_ConnectionPoint = null;
+                m_aEventSinkHelpers = null;
+            }
+        }
+    }
+}
