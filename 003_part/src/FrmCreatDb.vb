@@ -40,9 +40,16 @@ Public Class FrmCreatDb
     End Function
 
     Private Sub btnBegin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBegin.Click
+        Dim batches() As String = SchemaBatches()
+        Database.sConn = Database.MakeConn(txtServer.Text.Trim, "master", txtID.Text.Trim, txtPwd.Text)
+        Try
+            Call New Database().RunSql("CREATE DATABASE [" & My.Settings.DataBase & "]")
+        Catch ex As Exception
+            MessageBox.Show("创建数据库失败：" & ex.Message, Me.Text)
+            Return
+        End Try
         Database.sConn = Database.MakeConn(txtServer.Text.Trim, My.Settings.DataBase, txtID.Text.Trim, txtPwd.Text)
         myDB = New Database
-        Dim batches() As String = SchemaBatches()
         ProgressBar1.Maximum = batches.Length
         ProgressBar1.Value = 0
         dt.Clear()
