@@ -56,7 +56,9 @@ Public Class Dialogs
     Public Shared ReadOnly Messages As New List(Of String)
     ''' <summary>Called on each tick for every other open form (e.g. to close a modal one).</summary>
     Public Shared OnForm As Action(Of Form)
-    Private Shared timer As Timer
+    ''' <summary>The button that closes each message box (Cancel when None).</summary>
+    Public Shared Answer As DialogResult = DialogResult.None
+    <ThreadStatic()> Private Shared timer As Timer
 
     Public Shared Sub Clear()
         Messages.Clear()
@@ -75,7 +77,7 @@ Public Class Dialogs
             If f.GetType().Name = "MessageBoxForm" Then
                 Dim fld As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                 Messages.Add(If(fld Is Nothing, f.Text, CStr(fld.GetValue(f))))
-                f.Close()
+                If Answer = DialogResult.None Then f.Close() Else f.DialogResult = Answer
             ElseIf OnForm IsNot Nothing Then
                 OnForm(f)
             End If

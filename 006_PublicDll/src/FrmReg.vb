@@ -1,5 +1,5 @@
 Public Class FrmReg
-    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         ' Exits the whole application, not just this registration form.
         Application.Exit()
     End Sub

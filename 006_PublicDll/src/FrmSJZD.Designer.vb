@@ -5,6 +5,258 @@ Partial Class FrmSJZD
     'Windows 窗体设计器所必需的
     Private components As System.ComponentModel.IContainer
 
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Me.txtZDMC = New System.Windows.Forms.TextBox
+        Me.cmsZD = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.添加ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.删除ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.保存ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripSeparator
+        Me.退出ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SplitContainer1 = New System.Windows.Forms.SplitContainer
+        Me.dgvLB = New System.Windows.Forms.DataGridView
+        Me.cboRYLB = New System.Windows.Forms.ComboBox
+        Me.cboGZB = New System.Windows.Forms.ComboBox
+        Me.cboLX = New System.Windows.Forms.ComboBox
+        Me.dgvTemp = New System.Windows.Forms.DataGridView
+        Me.dgvInfo = New System.Windows.Forms.DataGridView
+        Me.Tools = New System.Windows.Forms.ToolStrip
+        Me.tsbAdd = New System.Windows.Forms.ToolStripButton
+        Me.tsbSave = New System.Windows.Forms.ToolStripButton
+        Me.tsbDel = New System.Windows.Forms.ToolStripButton
+        Me.tsbClose = New System.Windows.Forms.ToolStripButton
+        Me.lblTitle = New System.Windows.Forms.Label
+        Me.Panel2 = New System.Windows.Forms.Panel
+        Me.cmsZDLB = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.tsmAdd_lb = New System.Windows.Forms.ToolStripMenuItem
+        Me.tsmDel_lb = New System.Windows.Forms.ToolStripMenuItem
+        Me.tsmSave_lb = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator
+        Me.tslClose_lb = New System.Windows.Forms.ToolStripMenuItem
+        Me.cmsZD.SuspendLayout()
+        Me.SplitContainer1.Panel1.SuspendLayout()
+        Me.SplitContainer1.Panel2.SuspendLayout()
+        Me.SplitContainer1.SuspendLayout()
+        CType(Me.dgvLB, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dgvTemp, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dgvInfo, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Tools.SuspendLayout()
+        Me.Panel2.SuspendLayout()
+        Me.cmsZDLB.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'Tools
+        '
+        Me.Tools.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsbAdd, Me.tsbSave, Me.tsbDel, Me.tsbClose})
+        Me.Tools.Location = New System.Drawing.Point(0, 0)
+        Me.Tools.Name = "Tools"
+        Me.Tools.Size = New System.Drawing.Size(700, 25)
+        '
+        'tsbAdd
+        '
+        Me.tsbAdd.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.tsbAdd.Name = "tsbAdd"
+        Me.tsbAdd.Text = "添加"
+        '
+        'tsbSave
+        '
+        Me.tsbSave.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.tsbSave.Name = "tsbSave"
+        Me.tsbSave.Text = "保存"
+        '
+        'tsbDel
+        '
+        Me.tsbDel.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.tsbDel.Name = "tsbDel"
+        Me.tsbDel.Text = "删除"
+        '
+        'tsbClose
+        '
+        Me.tsbClose.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.tsbClose.Name = "tsbClose"
+        Me.tsbClose.Text = "关闭"
+        '
+        'SplitContainer1
+        '
+        Me.SplitContainer1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.SplitContainer1.Location = New System.Drawing.Point(0, 25)
+        Me.SplitContainer1.Name = "SplitContainer1"
+        '
+        'SplitContainer1.Panel1
+        '
+        Me.SplitContainer1.Panel1.Controls.Add(Me.dgvLB)
+        '
+        'SplitContainer1.Panel2
+        '
+        Me.SplitContainer1.Panel2.Controls.Add(Me.dgvInfo)
+        Me.SplitContainer1.Panel2.Controls.Add(Me.dgvTemp)
+        Me.SplitContainer1.Panel2.Controls.Add(Me.Panel2)
+        Me.SplitContainer1.Size = New System.Drawing.Size(700, 435)
+        Me.SplitContainer1.SplitterDistance = 220
+        '
+        'dgvLB
+        '
+        Me.dgvLB.AllowUserToAddRows = False
+        Me.dgvLB.AllowUserToDeleteRows = False
+        Me.dgvLB.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
+        Me.dgvLB.ContextMenuStrip = Me.cmsZD
+        Me.dgvLB.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.dgvLB.MultiSelect = False
+        Me.dgvLB.Name = "dgvLB"
+        Me.dgvLB.ReadOnly = True
+        Me.dgvLB.RowTemplate.Height = 23
+        Me.dgvLB.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        '
+        'cmsZD
+        '
+        Me.cmsZD.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.添加ToolStripMenuItem, Me.删除ToolStripMenuItem, Me.保存ToolStripMenuItem, Me.ToolStripMenuItem1, Me.退出ToolStripMenuItem})
+        Me.cmsZD.Name = "cmsZD"
+        '
+        '添加ToolStripMenuItem
+        '
+        Me.添加ToolStripMenuItem.Name = "添加ToolStripMenuItem"
+        Me.添加ToolStripMenuItem.Text = "添加类别"
+        '
+        '删除ToolStripMenuItem
+        '
+        Me.删除ToolStripMenuItem.Name = "删除ToolStripMenuItem"
+        Me.删除ToolStripMenuItem.Text = "删除"
+        '
+        '保存ToolStripMenuItem
+        '
+        Me.保存ToolStripMenuItem.Name = "保存ToolStripMenuItem"
+        Me.保存ToolStripMenuItem.Text = "保存"
+        '
+        'ToolStripMenuItem1
+        '
+        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
+        '
+        '退出ToolStripMenuItem
+        '
+        Me.退出ToolStripMenuItem.Name = "退出ToolStripMenuItem"
+        Me.退出ToolStripMenuItem.Text = "退出"
+        '
+        'Panel2
+        '
+        Me.Panel2.Controls.Add(Me.lblTitle)
+        Me.Panel2.Controls.Add(Me.txtZDMC)
+        Me.Panel2.Controls.Add(Me.cboRYLB)
+        Me.Panel2.Controls.Add(Me.cboGZB)
+        Me.Panel2.Controls.Add(Me.cboLX)
+        Me.Panel2.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.Size = New System.Drawing.Size(476, 40)
+        '
+        'lblTitle
+        '
+        Me.lblTitle.AutoSize = True
+        Me.lblTitle.Location = New System.Drawing.Point(12, 14)
+        Me.lblTitle.Name = "lblTitle"
+        Me.lblTitle.Text = "名称："
+        '
+        'txtZDMC
+        '
+        Me.txtZDMC.Location = New System.Drawing.Point(60, 10)
+        Me.txtZDMC.Name = "txtZDMC"
+        Me.txtZDMC.Size = New System.Drawing.Size(200, 21)
+        '
+        'cboRYLB
+        '
+        Me.cboRYLB.Location = New System.Drawing.Point(270, 10)
+        Me.cboRYLB.Name = "cboRYLB"
+        Me.cboRYLB.Size = New System.Drawing.Size(60, 20)
+        Me.cboRYLB.Visible = False
+        '
+        'cboGZB
+        '
+        Me.cboGZB.Location = New System.Drawing.Point(336, 10)
+        Me.cboGZB.Name = "cboGZB"
+        Me.cboGZB.Size = New System.Drawing.Size(60, 20)
+        Me.cboGZB.Visible = False
+        '
+        'cboLX
+        '
+        Me.cboLX.Location = New System.Drawing.Point(402, 10)
+        Me.cboLX.Name = "cboLX"
+        Me.cboLX.Size = New System.Drawing.Size(60, 20)
+        Me.cboLX.Visible = False
+        '
+        'dgvTemp
+        '
+        Me.dgvTemp.Location = New System.Drawing.Point(0, 40)
+        Me.dgvTemp.Name = "dgvTemp"
+        Me.dgvTemp.Size = New System.Drawing.Size(100, 60)
+        Me.dgvTemp.Visible = False
+        '
+        'dgvInfo
+        '
+        Me.dgvInfo.AllowUserToAddRows = False
+        Me.dgvInfo.AllowUserToDeleteRows = False
+        Me.dgvInfo.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
+        Me.dgvInfo.ContextMenuStrip = Me.cmsZDLB
+        Me.dgvInfo.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.dgvInfo.Name = "dgvInfo"
+        Me.dgvInfo.ReadOnly = True
+        Me.dgvInfo.RowTemplate.Height = 23
+        Me.dgvInfo.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
+        '
+        'cmsZDLB
+        '
+        Me.cmsZDLB.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsmAdd_lb, Me.tsmDel_lb, Me.tsmSave_lb, Me.ToolStripSeparator1, Me.tslClose_lb})
+        Me.cmsZDLB.Name = "cmsZDLB"
+        '
+        'tsmAdd_lb
+        '
+        Me.tsmAdd_lb.Name = "tsmAdd_lb"
+        Me.tsmAdd_lb.Text = "添加"
+        '
+        'tsmDel_lb
+        '
+        Me.tsmDel_lb.Name = "tsmDel_lb"
+        Me.tsmDel_lb.Text = "删除"
+        '
+        'tsmSave_lb
+        '
+        Me.tsmSave_lb.Name = "tsmSave_lb"
+        Me.tsmSave_lb.Text = "保存"
+        '
+        'ToolStripSeparator1
+        '
+        Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
+        '
+        'tslClose_lb
+        '
+        Me.tslClose_lb.Name = "tslClose_lb"
+        Me.tslClose_lb.Text = "关闭"
+        '
+        'FrmSJZD
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(700, 460)
+        Me.Controls.Add(Me.SplitContainer1)
+        Me.Controls.Add(Me.Tools)
+        Me.Name = "FrmSJZD"
+        Me.Text = "数据字典"
+        Me.cmsZD.ResumeLayout(False)
+        Me.SplitContainer1.Panel1.ResumeLayout(False)
+        Me.SplitContainer1.Panel2.ResumeLayout(False)
+        Me.SplitContainer1.ResumeLayout(False)
+        CType(Me.dgvLB, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dgvTemp, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dgvInfo, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Tools.ResumeLayout(False)
+        Me.Tools.PerformLayout()
+        Me.Panel2.ResumeLayout(False)
+        Me.Panel2.PerformLayout()
+        Me.cmsZDLB.ResumeLayout(False)
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
     Friend WithEvents txtZDMC As System.Windows.Forms.TextBox
     Friend WithEvents cmsZD As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents 添加ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
