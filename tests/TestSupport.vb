@@ -26,8 +26,12 @@ Public Class TestDb
             Dim psi As New ProcessStartInfo("mono", """" & exe & """ " & port & " """ & dir & """")
             psi.UseShellExecute = False
             psi.RedirectStandardOutput = True
+            psi.RedirectStandardError = True
             Dim server As Process = Process.Start(psi)
-            AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() If Not server.HasExited Then server.Kill()
+            server.BeginErrorReadLine()
+            Dim stopServer As EventHandler = Sub() If Not server.HasExited Then server.Kill()
+            AddHandler AppDomain.CurrentDomain.ProcessExit, stopServer
+            AddHandler AppDomain.CurrentDomain.DomainUnload, stopServer
             server.StandardOutput.ReadLine()
             strServer = "127.0.0.1," & port
         End If
