@@ -4,6 +4,213 @@ Partial Class FrmJZCX
 
     Private components As System.ComponentModel.IContainer
 
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Me.Label3 = New System.Windows.Forms.Label
+        Me.dtpEnd = New System.Windows.Forms.DateTimePicker
+        Me.dtpBegin = New System.Windows.Forms.DateTimePicker
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.Panel2 = New System.Windows.Forms.Panel
+        Me.btnAll = New System.Windows.Forms.Button
+        Me.btnClose = New System.Windows.Forms.Button
+        Me.btnCopy = New System.Windows.Forms.Button
+        Me.btnFind = New System.Windows.Forms.Button
+        Me.txtXM = New System.Windows.Forms.TextBox
+        Me.rdbXM = New System.Windows.Forms.RadioButton
+        Me.cboNJ = New System.Windows.Forms.ComboBox
+        Me.rdbNJ = New System.Windows.Forms.RadioButton
+        Me.cboBJ = New System.Windows.Forms.ComboBox
+        Me.rdbBJ = New System.Windows.Forms.RadioButton
+        Me.dgvInfo = New System.Windows.Forms.DataGridView
+        Me.Panel1 = New System.Windows.Forms.Panel
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.stsZT = New System.Windows.Forms.StatusStrip
+        Me.ToolStripStatusLabel1 = New System.Windows.Forms.ToolStripStatusLabel
+        Me.tslZT = New System.Windows.Forms.ToolStripStatusLabel
+        CType(Me.dgvInfo, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Panel2.SuspendLayout()
+        Me.Panel1.SuspendLayout()
+        Me.stsZT.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'Label3
+        '
+        Me.Label3.Location = New System.Drawing.Point(218, 45)
+        Me.Label3.AutoSize = True
+        Me.Label3.Name = "Label3"
+        Me.Label3.Text = "至"
+        '
+        'dtpEnd
+        '
+        Me.dtpEnd.Location = New System.Drawing.Point(240, 42)
+        Me.dtpEnd.Size = New System.Drawing.Size(120, 21)
+        Me.dtpEnd.Name = "dtpEnd"
+        Me.dtpEnd.Format = System.Windows.Forms.DateTimePickerFormat.Short
+        '
+        'dtpBegin
+        '
+        Me.dtpBegin.Location = New System.Drawing.Point(90, 42)
+        Me.dtpBegin.Size = New System.Drawing.Size(120, 21)
+        Me.dtpBegin.Name = "dtpBegin"
+        Me.dtpBegin.Format = System.Windows.Forms.DateTimePickerFormat.Short
+        '
+        'Label2
+        '
+        Me.Label2.Location = New System.Drawing.Point(12, 45)
+        Me.Label2.AutoSize = True
+        Me.Label2.Name = "Label2"
+        Me.Label2.Text = "日期："
+        '
+        'Panel2
+        '
+        Me.Panel2.Controls.Add(Me.rdbXM)
+        Me.Panel2.Controls.Add(Me.txtXM)
+        Me.Panel2.Controls.Add(Me.rdbNJ)
+        Me.Panel2.Controls.Add(Me.cboNJ)
+        Me.Panel2.Controls.Add(Me.rdbBJ)
+        Me.Panel2.Controls.Add(Me.cboBJ)
+        Me.Panel2.Controls.Add(Me.Label2)
+        Me.Panel2.Controls.Add(Me.dtpBegin)
+        Me.Panel2.Controls.Add(Me.Label3)
+        Me.Panel2.Controls.Add(Me.dtpEnd)
+        Me.Panel2.Controls.Add(Me.btnFind)
+        Me.Panel2.Controls.Add(Me.btnAll)
+        Me.Panel2.Controls.Add(Me.btnCopy)
+        Me.Panel2.Controls.Add(Me.btnClose)
+        Me.Panel2.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel2.Size = New System.Drawing.Size(900, 75)
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.Location = New System.Drawing.Point(0, 40)
+        '
+        'btnAll
+        '
+        Me.btnAll.Location = New System.Drawing.Point(463, 42)
+        Me.btnAll.Size = New System.Drawing.Size(75, 23)
+        Me.btnAll.Name = "btnAll"
+        Me.btnAll.Text = "全部"
+        '
+        'btnClose
+        '
+        Me.btnClose.Location = New System.Drawing.Point(629, 42)
+        Me.btnClose.Size = New System.Drawing.Size(75, 23)
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Text = "关闭"
+        '
+        'btnCopy
+        '
+        Me.btnCopy.Location = New System.Drawing.Point(546, 42)
+        Me.btnCopy.Size = New System.Drawing.Size(75, 23)
+        Me.btnCopy.Name = "btnCopy"
+        Me.btnCopy.Text = "复制"
+        '
+        'btnFind
+        '
+        Me.btnFind.Location = New System.Drawing.Point(380, 42)
+        Me.btnFind.Size = New System.Drawing.Size(75, 23)
+        Me.btnFind.Name = "btnFind"
+        Me.btnFind.Text = "查询"
+        '
+        'txtXM
+        '
+        Me.txtXM.Location = New System.Drawing.Point(110, 12)
+        Me.txtXM.Size = New System.Drawing.Size(120, 21)
+        Me.txtXM.Name = "txtXM"
+        '
+        'rdbXM
+        '
+        Me.rdbXM.Location = New System.Drawing.Point(12, 12)
+        Me.rdbXM.AutoSize = True
+        Me.rdbXM.Name = "rdbXM"
+        Me.rdbXM.Text = "姓名"
+        '
+        'cboNJ
+        '
+        Me.cboNJ.Location = New System.Drawing.Point(336, 12)
+        Me.cboNJ.Size = New System.Drawing.Size(120, 21)
+        Me.cboNJ.Name = "cboNJ"
+        '
+        'rdbNJ
+        '
+        Me.rdbNJ.Location = New System.Drawing.Point(238, 12)
+        Me.rdbNJ.AutoSize = True
+        Me.rdbNJ.Name = "rdbNJ"
+        Me.rdbNJ.Text = "学年"
+        '
+        'cboBJ
+        '
+        Me.cboBJ.Location = New System.Drawing.Point(562, 12)
+        Me.cboBJ.Size = New System.Drawing.Size(120, 21)
+        Me.cboBJ.Name = "cboBJ"
+        '
+        'rdbBJ
+        '
+        Me.rdbBJ.Location = New System.Drawing.Point(464, 12)
+        Me.rdbBJ.AutoSize = True
+        Me.rdbBJ.Name = "rdbBJ"
+        Me.rdbBJ.Text = "班级"
+        '
+        'dgvInfo
+        '
+        Me.dgvInfo.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.dgvInfo.Name = "dgvInfo"
+        Me.dgvInfo.AllowUserToAddRows = False
+        Me.dgvInfo.RowTemplate.Height = 23
+        '
+        'Panel1
+        '
+        Me.Panel1.Controls.Add(Me.Label1)
+        Me.Panel1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel1.Size = New System.Drawing.Size(900, 40)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Location = New System.Drawing.Point(0, 0)
+        '
+        'Label1
+        '
+        Me.Label1.Location = New System.Drawing.Point(12, 15)
+        Me.Label1.AutoSize = True
+        Me.Label1.Name = "Label1"
+        Me.Label1.Text = "接种记录查询"
+        '
+        'stsZT
+        '
+        Me.stsZT.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripStatusLabel1, Me.tslZT})
+        Me.stsZT.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.stsZT.Name = "stsZT"
+        '
+        'ToolStripStatusLabel1
+        '
+        Me.ToolStripStatusLabel1.Name = "ToolStripStatusLabel1"
+        Me.ToolStripStatusLabel1.Text = "状态："
+        '
+        'tslZT
+        '
+        Me.tslZT.Name = "tslZT"
+        Me.tslZT.Text = "就绪"
+        '
+        'FrmJZCX
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(900, 600)
+        Me.Controls.Add(Me.dgvInfo)
+        Me.Controls.Add(Me.Panel2)
+        Me.Controls.Add(Me.stsZT)
+        Me.Controls.Add(Me.Panel1)
+        Me.Name = "FrmJZCX"
+        Me.Text = "接种记录查询"
+        CType(Me.dgvInfo, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Panel2.ResumeLayout(False)
+        Me.Panel2.PerformLayout()
+        Me.Panel1.ResumeLayout(False)
+        Me.Panel1.PerformLayout()
+        Me.stsZT.ResumeLayout(False)
+        Me.stsZT.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents dtpEnd As System.Windows.Forms.DateTimePicker
     Friend WithEvents dtpBegin As System.Windows.Forms.DateTimePicker

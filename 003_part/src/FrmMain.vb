@@ -245,6 +245,18 @@ Partial Public Class FrmMain
     Private Sub FrmMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         tsmZTL.Checked = True
         ShowUser()
+        ' 只显示在功能模块（FrmGNMK）中开启的模块
+        tsmSP.Visible = My.Settings.ModuleSP
+        tsbBZSP.Visible = My.Settings.ModuleSP
+        tsmJK.Visible = My.Settings.ModuleJK
+        tsmPJ.Visible = My.Settings.ModulePJ
+        tsmJG.Visible = My.Settings.ModuleJG
+        tsmWZ.Visible = My.Settings.ModuleWZ
+        If Not My.Settings.ModuleSP Then TabLeft.TabPages.Remove(TabSP)
+        If Not My.Settings.ModuleJK Then TabLeft.TabPages.Remove(TabJK)
+        If Not My.Settings.ModulePJ Then TabLeft.TabPages.Remove(TabPJGL)
+        If Not My.Settings.ModuleJG Then TabLeft.TabPages.Remove(TabJG)
+        If Not My.Settings.ModuleWZ Then TabLeft.TabPages.Remove(TabWZ)
     End Sub
 
     '-------------------------- 工具栏按钮（菜单 MenuAction1..10 转到这里）

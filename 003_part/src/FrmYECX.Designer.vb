@@ -5,6 +5,227 @@ Partial Class FrmYECX
     'Windows 窗体设计器所必需的
     Private components As System.ComponentModel.IContainer
 
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Me.Panel1 = New System.Windows.Forms.Panel
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.Panel2 = New System.Windows.Forms.Panel
+        Me.btnClose = New System.Windows.Forms.Button
+        Me.btnCopy = New System.Windows.Forms.Button
+        Me.btnFind = New System.Windows.Forms.Button
+        Me.txtMQDH = New System.Windows.Forms.TextBox
+        Me.rdbMQDH = New System.Windows.Forms.RadioButton
+        Me.txtXM = New System.Windows.Forms.TextBox
+        Me.rdbXM = New System.Windows.Forms.RadioButton
+        Me.cboNJ = New System.Windows.Forms.ComboBox
+        Me.rdbNJ = New System.Windows.Forms.RadioButton
+        Me.cboBJ = New System.Windows.Forms.ComboBox
+        Me.cboZT = New System.Windows.Forms.ComboBox
+        Me.rdbZT = New System.Windows.Forms.RadioButton
+        Me.rdbBJ = New System.Windows.Forms.RadioButton
+        Me.txtFQDH = New System.Windows.Forms.TextBox
+        Me.rdbFQDH = New System.Windows.Forms.RadioButton
+        Me.dgvInfo = New System.Windows.Forms.DataGridView
+        Me.stsZT = New System.Windows.Forms.StatusStrip
+        Me.ToolStripStatusLabel1 = New System.Windows.Forms.ToolStripStatusLabel
+        Me.tslZT = New System.Windows.Forms.ToolStripStatusLabel
+        Me.btnAll = New System.Windows.Forms.Button
+        CType(Me.dgvInfo, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Panel1.SuspendLayout()
+        Me.Panel2.SuspendLayout()
+        Me.stsZT.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'Panel1
+        '
+        Me.Panel1.Controls.Add(Me.Label1)
+        Me.Panel1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel1.Size = New System.Drawing.Size(900, 40)
+        Me.Panel1.Name = "Panel1"
+        '
+        'Label1
+        '
+        Me.Label1.Location = New System.Drawing.Point(12, 15)
+        Me.Label1.AutoSize = True
+        Me.Label1.Name = "Label1"
+        Me.Label1.Text = "幼儿信息查询"
+        '
+        'Panel2
+        '
+        Me.Panel2.Controls.Add(Me.rdbXM)
+        Me.Panel2.Controls.Add(Me.txtXM)
+        Me.Panel2.Controls.Add(Me.rdbBJ)
+        Me.Panel2.Controls.Add(Me.cboBJ)
+        Me.Panel2.Controls.Add(Me.rdbNJ)
+        Me.Panel2.Controls.Add(Me.cboNJ)
+        Me.Panel2.Controls.Add(Me.rdbZT)
+        Me.Panel2.Controls.Add(Me.cboZT)
+        Me.Panel2.Controls.Add(Me.rdbFQDH)
+        Me.Panel2.Controls.Add(Me.txtFQDH)
+        Me.Panel2.Controls.Add(Me.rdbMQDH)
+        Me.Panel2.Controls.Add(Me.txtMQDH)
+        Me.Panel2.Controls.Add(Me.btnFind)
+        Me.Panel2.Controls.Add(Me.btnAll)
+        Me.Panel2.Controls.Add(Me.btnCopy)
+        Me.Panel2.Controls.Add(Me.btnClose)
+        Me.Panel2.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel2.Size = New System.Drawing.Size(900, 112)
+        Me.Panel2.Name = "Panel2"
+        '
+        'btnClose
+        '
+        Me.btnClose.Location = New System.Drawing.Point(261, 72)
+        Me.btnClose.Size = New System.Drawing.Size(75, 23)
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Text = "关闭"
+        '
+        'btnCopy
+        '
+        Me.btnCopy.Location = New System.Drawing.Point(178, 72)
+        Me.btnCopy.Size = New System.Drawing.Size(75, 23)
+        Me.btnCopy.Name = "btnCopy"
+        Me.btnCopy.Text = "复制"
+        '
+        'btnFind
+        '
+        Me.btnFind.Location = New System.Drawing.Point(12, 72)
+        Me.btnFind.Size = New System.Drawing.Size(75, 23)
+        Me.btnFind.Name = "btnFind"
+        Me.btnFind.Text = "查询"
+        '
+        'txtMQDH
+        '
+        Me.txtMQDH.Location = New System.Drawing.Point(562, 42)
+        Me.txtMQDH.Size = New System.Drawing.Size(120, 21)
+        Me.txtMQDH.Name = "txtMQDH"
+        '
+        'rdbMQDH
+        '
+        Me.rdbMQDH.Location = New System.Drawing.Point(464, 42)
+        Me.rdbMQDH.AutoSize = True
+        Me.rdbMQDH.Name = "rdbMQDH"
+        Me.rdbMQDH.Text = "母亲电话"
+        '
+        'txtXM
+        '
+        Me.txtXM.Location = New System.Drawing.Point(110, 12)
+        Me.txtXM.Size = New System.Drawing.Size(120, 21)
+        Me.txtXM.Name = "txtXM"
+        '
+        'rdbXM
+        '
+        Me.rdbXM.Location = New System.Drawing.Point(12, 12)
+        Me.rdbXM.AutoSize = True
+        Me.rdbXM.Name = "rdbXM"
+        Me.rdbXM.Text = "姓名"
+        Me.rdbXM.Checked = True
+        '
+        'cboNJ
+        '
+        Me.cboNJ.Location = New System.Drawing.Point(562, 12)
+        Me.cboNJ.Size = New System.Drawing.Size(120, 21)
+        Me.cboNJ.Name = "cboNJ"
+        '
+        'rdbNJ
+        '
+        Me.rdbNJ.Location = New System.Drawing.Point(464, 12)
+        Me.rdbNJ.AutoSize = True
+        Me.rdbNJ.Name = "rdbNJ"
+        Me.rdbNJ.Text = "学年"
+        '
+        'cboBJ
+        '
+        Me.cboBJ.Location = New System.Drawing.Point(336, 12)
+        Me.cboBJ.Size = New System.Drawing.Size(120, 21)
+        Me.cboBJ.Name = "cboBJ"
+        '
+        'cboZT
+        '
+        Me.cboZT.Location = New System.Drawing.Point(110, 42)
+        Me.cboZT.Size = New System.Drawing.Size(120, 21)
+        Me.cboZT.Name = "cboZT"
+        '
+        'rdbZT
+        '
+        Me.rdbZT.Location = New System.Drawing.Point(12, 42)
+        Me.rdbZT.AutoSize = True
+        Me.rdbZT.Name = "rdbZT"
+        Me.rdbZT.Text = "状态"
+        '
+        'rdbBJ
+        '
+        Me.rdbBJ.Location = New System.Drawing.Point(238, 12)
+        Me.rdbBJ.AutoSize = True
+        Me.rdbBJ.Name = "rdbBJ"
+        Me.rdbBJ.Text = "班级"
+        '
+        'txtFQDH
+        '
+        Me.txtFQDH.Location = New System.Drawing.Point(336, 42)
+        Me.txtFQDH.Size = New System.Drawing.Size(120, 21)
+        Me.txtFQDH.Name = "txtFQDH"
+        '
+        'rdbFQDH
+        '
+        Me.rdbFQDH.Location = New System.Drawing.Point(238, 42)
+        Me.rdbFQDH.AutoSize = True
+        Me.rdbFQDH.Name = "rdbFQDH"
+        Me.rdbFQDH.Text = "父亲电话"
+        '
+        'dgvInfo
+        '
+        Me.dgvInfo.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.dgvInfo.Name = "dgvInfo"
+        Me.dgvInfo.AllowUserToAddRows = False
+        Me.dgvInfo.RowTemplate.Height = 23
+        '
+        'stsZT
+        '
+        Me.stsZT.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripStatusLabel1, Me.tslZT})
+        Me.stsZT.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.stsZT.Name = "stsZT"
+        '
+        'ToolStripStatusLabel1
+        '
+        Me.ToolStripStatusLabel1.Name = "ToolStripStatusLabel1"
+        Me.ToolStripStatusLabel1.Text = "状态："
+        '
+        'tslZT
+        '
+        Me.tslZT.Name = "tslZT"
+        Me.tslZT.Text = "就绪"
+        '
+        'btnAll
+        '
+        Me.btnAll.Location = New System.Drawing.Point(95, 72)
+        Me.btnAll.Size = New System.Drawing.Size(75, 23)
+        Me.btnAll.Name = "btnAll"
+        Me.btnAll.Text = "全部"
+        '
+        'FrmYECX
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(900, 600)
+        Me.Controls.Add(Me.dgvInfo)
+        Me.Controls.Add(Me.stsZT)
+        Me.Controls.Add(Me.Panel2)
+        Me.Controls.Add(Me.Panel1)
+        Me.Name = "FrmYECX"
+        Me.Text = "幼儿查询"
+        CType(Me.dgvInfo, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Panel1.ResumeLayout(False)
+        Me.Panel1.PerformLayout()
+        Me.Panel2.ResumeLayout(False)
+        Me.Panel2.PerformLayout()
+        Me.stsZT.ResumeLayout(False)
+        Me.stsZT.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Panel2 As System.Windows.Forms.Panel

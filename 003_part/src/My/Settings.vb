@@ -53,6 +53,66 @@ Namespace My
                 Me("Password") = value
             End Set
         End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("True")> _
+        Public Property ModuleSP() As Boolean
+            Get
+                Return CType(Me("ModuleSP"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("ModuleSP") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("True")> _
+        Public Property ModuleJK() As Boolean
+            Get
+                Return CType(Me("ModuleJK"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("ModuleJK") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("True")> _
+        Public Property ModulePJ() As Boolean
+            Get
+                Return CType(Me("ModulePJ"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("ModulePJ") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("True")> _
+        Public Property ModuleJG() As Boolean
+            Get
+                Return CType(Me("ModuleJG"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("ModuleJG") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("True")> _
+        Public Property ModuleWZ() As Boolean
+            Get
+                Return CType(Me("ModuleWZ"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("ModuleWZ") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("False")> _
+        Public Property ModuleKQHS() As Boolean
+            Get
+                Return CType(Me("ModuleKQHS"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("ModuleKQHS") = value
+            End Set
+        End Property
     End Class
 
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
