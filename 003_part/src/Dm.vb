@@ -4,12 +4,10 @@
 Public Class Dm
 
     ''' <summary>
-    ''' 用查询结果填充 dt；dt 为 Nothing 时新建
+    ''' 用查询结果填充 dt（dt 可以为 Nothing）
     ''' </summary>
     Public Shared Sub Fill(ByRef dt As DataTable, ByVal strSql As String)
-        If dt Is Nothing Then dt = New DataTable
-        dt.Clear()
-        dt.Merge(New Database().GetTable(strSql))
+        dt = New Database().GetTable(strSql)
     End Sub
 
     ''' <summary>

@@ -11,7 +11,7 @@ Public Class FrmBJSZ
     ''' <summary>
     ''' Ends the class setup screen; the tables above last only as long as this form.
     ''' </summary>
-    Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbClose.Click
         Me.Close()
     End Sub
 

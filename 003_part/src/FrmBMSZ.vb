@@ -10,7 +10,7 @@ Public Class FrmBMSZ
     ''' <summary>
     ''' Ends the department setup screen; its fields last only as long as this form.
     ''' </summary>
-    Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbClose.Click
         Me.Close()
     End Sub
 

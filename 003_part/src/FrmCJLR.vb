@@ -14,7 +14,7 @@ Public Class FrmCJLR
     ''' <summary>
     ''' Only closes this form; this handler runs no save or check before closing.
     ''' </summary>
-    Private Sub tsbClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsbClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbClose.Click
         Me.Close()
     End Sub
 End Class

@@ -7,7 +7,7 @@ Public Class FrmCMGL
     ''' <summary>
     ''' Only closes this form; no other step runs here.
     ''' </summary>
-    Private Sub tsbClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsbClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbClose.Click
         Me.Close()
     End Sub
  

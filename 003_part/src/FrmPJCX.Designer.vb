@@ -17,6 +17,336 @@ Partial Class FrmPJCX
     'Windows 窗体设计器所必需的
     Private components As System.ComponentModel.IContainer
 
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Me.Label5 = New System.Windows.Forms.Label
+        Me.trvInfo = New System.Windows.Forms.TreeView
+        Me.Label4 = New System.Windows.Forms.Label
+        Me.txtXM = New System.Windows.Forms.TextBox
+        Me.tss2 = New System.Windows.Forms.ToolStripSeparator
+        Me.Label3 = New System.Windows.Forms.Label
+        Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator
+        Me.tsbClose = New System.Windows.Forms.ToolStripButton
+        Me.dgvInfo = New System.Windows.Forms.DataGridView
+        Me.A = New System.Windows.Forms.DataGridViewCheckBoxColumn
+        Me.B = New System.Windows.Forms.DataGridViewCheckBoxColumn
+        Me.C = New System.Windows.Forms.DataGridViewCheckBoxColumn
+        Me.cboBJ = New System.Windows.Forms.ComboBox
+        Me.cboNJ = New System.Windows.Forms.ComboBox
+        Me.tslZT = New System.Windows.Forms.ToolStripStatusLabel
+        Me.ToolStripStatusLabel1 = New System.Windows.Forms.ToolStripStatusLabel
+        Me.stsZT = New System.Windows.Forms.StatusStrip
+        Me.tools = New System.Windows.Forms.ToolStrip
+        Me.tsbEdit = New System.Windows.Forms.ToolStripButton
+        Me.tsbCopy = New System.Windows.Forms.ToolStripButton
+        Me.pnlLeft = New System.Windows.Forms.Panel
+        Me.Panel2 = New System.Windows.Forms.Panel
+        Me.txtXH = New System.Windows.Forms.TextBox
+        Me.timeInfo = New System.Windows.Forms.Timer(Me.components)
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.Panel1 = New System.Windows.Forms.Panel
+        Me.dtpBegin = New System.Windows.Forms.DateTimePicker
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.Splitter1 = New System.Windows.Forms.Splitter
+        Me.ToolStripStatusLabel2 = New System.Windows.Forms.ToolStripStatusLabel
+        Me.Label6 = New System.Windows.Forms.Label
+        Me.dtpEnd = New System.Windows.Forms.DateTimePicker
+        Me.tslName = New System.Windows.Forms.ToolStripLabel
+        Me.tstName = New System.Windows.Forms.ToolStripTextBox
+        Me.tsbFind = New System.Windows.Forms.ToolStripButton
+        Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator
+        Me.dgvJL = New System.Windows.Forms.DataGridView
+        Me.Panel3 = New System.Windows.Forms.Panel
+        Me.Splitter2 = New System.Windows.Forms.Splitter
+        Me.tsbDel = New System.Windows.Forms.ToolStripButton
+        Me.tsbVideo = New System.Windows.Forms.ToolStripButton
+        CType(Me.dgvInfo, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dgvJL, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.stsZT.SuspendLayout()
+        Me.tools.SuspendLayout()
+        Me.pnlLeft.SuspendLayout()
+        Me.Panel2.SuspendLayout()
+        Me.Panel1.SuspendLayout()
+        Me.Panel3.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'Label5
+        '
+        Me.Label5.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Label5.Name = "Label5"
+        Me.Label5.Text = "评价记录"
+        '
+        'trvInfo
+        '
+        Me.trvInfo.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.trvInfo.Name = "trvInfo"
+        '
+        'Label4
+        '
+        Me.Label4.Location = New System.Drawing.Point(12, 51)
+        Me.Label4.AutoSize = True
+        Me.Label4.Name = "Label4"
+        Me.Label4.Text = "姓名："
+        '
+        'txtXM
+        '
+        Me.txtXM.Location = New System.Drawing.Point(92, 48)
+        Me.txtXM.Size = New System.Drawing.Size(120, 21)
+        Me.txtXM.Name = "txtXM"
+        '
+        'tss2
+        '
+        Me.tss2.Name = "tss2"
+        '
+        'Label3
+        '
+        Me.Label3.Location = New System.Drawing.Point(442, 23)
+        Me.Label3.AutoSize = True
+        Me.Label3.Name = "Label3"
+        Me.Label3.Text = "学号："
+        '
+        'ToolStripSeparator1
+        '
+        Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
+        '
+        'tsbClose
+        '
+        Me.tsbClose.Name = "tsbClose"
+        Me.tsbClose.Text = "关闭"
+        '
+        'dgvInfo
+        '
+        Me.dgvInfo.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.A, Me.B, Me.C})
+        Me.dgvInfo.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.dgvInfo.Name = "dgvInfo"
+        Me.dgvInfo.AllowUserToAddRows = False
+        Me.dgvInfo.RowTemplate.Height = 23
+        '
+        'A
+        '
+        Me.A.HeaderText = "好"
+        Me.A.Name = "A"
+        '
+        'B
+        '
+        Me.B.HeaderText = "中"
+        Me.B.Name = "B"
+        '
+        'C
+        '
+        Me.C.HeaderText = "差"
+        Me.C.Name = "C"
+        '
+        'cboBJ
+        '
+        Me.cboBJ.Location = New System.Drawing.Point(140, 12)
+        Me.cboBJ.Size = New System.Drawing.Size(120, 21)
+        Me.cboBJ.Name = "cboBJ"
+        '
+        'cboNJ
+        '
+        Me.cboNJ.Location = New System.Drawing.Point(12, 12)
+        Me.cboNJ.Size = New System.Drawing.Size(120, 21)
+        Me.cboNJ.Name = "cboNJ"
+        '
+        'tslZT
+        '
+        Me.tslZT.Name = "tslZT"
+        Me.tslZT.Text = "就绪"
+        '
+        'ToolStripStatusLabel1
+        '
+        Me.ToolStripStatusLabel1.Name = "ToolStripStatusLabel1"
+        Me.ToolStripStatusLabel1.Text = "状态："
+        '
+        'stsZT
+        '
+        Me.stsZT.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripStatusLabel1, Me.tslZT, Me.ToolStripStatusLabel2})
+        Me.stsZT.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.stsZT.Name = "stsZT"
+        '
+        'tools
+        '
+        Me.tools.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsbEdit, Me.tsbDel, Me.ToolStripSeparator1, Me.tslName, Me.tstName, Me.tsbFind, Me.ToolStripSeparator2, Me.tsbCopy, Me.tss2, Me.tsbVideo, Me.tsbClose})
+        Me.tools.Dock = System.Windows.Forms.DockStyle.Top
+        Me.tools.Name = "tools"
+        '
+        'tsbEdit
+        '
+        Me.tsbEdit.Name = "tsbEdit"
+        Me.tsbEdit.Text = "修改"
+        '
+        'tsbCopy
+        '
+        Me.tsbCopy.Name = "tsbCopy"
+        Me.tsbCopy.Text = "复制"
+        '
+        'pnlLeft
+        '
+        Me.pnlLeft.Controls.Add(Me.trvInfo)
+        Me.pnlLeft.Controls.Add(Me.Panel2)
+        Me.pnlLeft.Dock = System.Windows.Forms.DockStyle.Left
+        Me.pnlLeft.Size = New System.Drawing.Size(270, 500)
+        Me.pnlLeft.Name = "pnlLeft"
+        '
+        'Panel2
+        '
+        Me.Panel2.Controls.Add(Me.cboNJ)
+        Me.Panel2.Controls.Add(Me.cboBJ)
+        Me.Panel2.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel2.Size = New System.Drawing.Size(960, 52)
+        Me.Panel2.Name = "Panel2"
+        '
+        'txtXH
+        '
+        Me.txtXH.Location = New System.Drawing.Point(522, 20)
+        Me.txtXH.Size = New System.Drawing.Size(120, 21)
+        Me.txtXH.Name = "txtXH"
+        '
+        'timeInfo
+        '
+        '
+        'Label2
+        '
+        Me.Label2.Location = New System.Drawing.Point(442, 51)
+        Me.Label2.AutoSize = True
+        Me.Label2.Name = "Label2"
+        Me.Label2.Text = "评价：A 好，B 中，C 差"
+        '
+        'Panel1
+        '
+        Me.Panel1.Controls.Add(Me.Label1)
+        Me.Panel1.Controls.Add(Me.dtpBegin)
+        Me.Panel1.Controls.Add(Me.Label6)
+        Me.Panel1.Controls.Add(Me.dtpEnd)
+        Me.Panel1.Controls.Add(Me.Label3)
+        Me.Panel1.Controls.Add(Me.txtXH)
+        Me.Panel1.Controls.Add(Me.Label4)
+        Me.Panel1.Controls.Add(Me.txtXM)
+        Me.Panel1.Controls.Add(Me.Label2)
+        Me.Panel1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel1.Size = New System.Drawing.Size(665, 80)
+        Me.Panel1.Name = "Panel1"
+        '
+        'dtpBegin
+        '
+        Me.dtpBegin.Location = New System.Drawing.Point(92, 20)
+        Me.dtpBegin.Size = New System.Drawing.Size(120, 21)
+        Me.dtpBegin.Name = "dtpBegin"
+        '
+        'Label1
+        '
+        Me.Label1.Location = New System.Drawing.Point(12, 23)
+        Me.Label1.AutoSize = True
+        Me.Label1.Name = "Label1"
+        Me.Label1.Text = "开始日期："
+        '
+        'Splitter1
+        '
+        Me.Splitter1.Dock = System.Windows.Forms.DockStyle.Left
+        Me.Splitter1.Name = "Splitter1"
+        '
+        'ToolStripStatusLabel2
+        '
+        Me.ToolStripStatusLabel2.Name = "ToolStripStatusLabel2"
+        Me.ToolStripStatusLabel2.Text = " "
+        '
+        'Label6
+        '
+        Me.Label6.Location = New System.Drawing.Point(227, 23)
+        Me.Label6.AutoSize = True
+        Me.Label6.Name = "Label6"
+        Me.Label6.Text = "结束日期："
+        '
+        'dtpEnd
+        '
+        Me.dtpEnd.Location = New System.Drawing.Point(307, 20)
+        Me.dtpEnd.Size = New System.Drawing.Size(120, 21)
+        Me.dtpEnd.Name = "dtpEnd"
+        '
+        'tslName
+        '
+        Me.tslName.Name = "tslName"
+        Me.tslName.Text = "姓名："
+        '
+        'tstName
+        '
+        Me.tstName.Name = "tstName"
+        '
+        'tsbFind
+        '
+        Me.tsbFind.Name = "tsbFind"
+        Me.tsbFind.Text = "查询"
+        '
+        'ToolStripSeparator2
+        '
+        Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
+        '
+        'dgvJL
+        '
+        Me.dgvJL.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.dgvJL.Name = "dgvJL"
+        Me.dgvJL.AllowUserToAddRows = False
+        Me.dgvJL.RowTemplate.Height = 23
+        '
+        'Panel3
+        '
+        Me.Panel3.Controls.Add(Me.dgvJL)
+        Me.Panel3.Controls.Add(Me.Label5)
+        Me.Panel3.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.Panel3.Size = New System.Drawing.Size(690, 160)
+        Me.Panel3.Name = "Panel3"
+        '
+        'Splitter2
+        '
+        Me.Splitter2.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.Splitter2.Name = "Splitter2"
+        '
+        'tsbDel
+        '
+        Me.tsbDel.Name = "tsbDel"
+        Me.tsbDel.Text = "删除"
+        '
+        'tsbVideo
+        '
+        Me.tsbVideo.Name = "tsbVideo"
+        Me.tsbVideo.Text = "操作视频"
+        '
+        'FrmPJCX
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(960, 640)
+        Me.Controls.Add(Me.dgvInfo)
+        Me.Controls.Add(Me.Splitter2)
+        Me.Controls.Add(Me.Panel3)
+        Me.Controls.Add(Me.Panel1)
+        Me.Controls.Add(Me.Splitter1)
+        Me.Controls.Add(Me.pnlLeft)
+        Me.Controls.Add(Me.stsZT)
+        Me.Controls.Add(Me.tools)
+        Me.Name = "FrmPJCX"
+        Me.Text = "评价查询"
+        CType(Me.dgvInfo, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dgvJL, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.stsZT.ResumeLayout(False)
+        Me.stsZT.PerformLayout()
+        Me.tools.ResumeLayout(False)
+        Me.tools.PerformLayout()
+        Me.pnlLeft.ResumeLayout(False)
+        Me.pnlLeft.PerformLayout()
+        Me.Panel2.ResumeLayout(False)
+        Me.Panel2.PerformLayout()
+        Me.Panel1.ResumeLayout(False)
+        Me.Panel1.PerformLayout()
+        Me.Panel3.ResumeLayout(False)
+        Me.Panel3.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents trvInfo As System.Windows.Forms.TreeView
     Friend WithEvents Label4 As System.Windows.Forms.Label

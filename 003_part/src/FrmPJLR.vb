@@ -12,7 +12,7 @@ Public Class FrmPJLR
     Private strValue2 As String
     Private strValue3 As String
     Private intCount As Integer
-    Private Sub tsbClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsbClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbClose.Click
         ' Close raises FormClosing first, so a handler there can still cancel it.
         Me.Close()
     End Sub

@@ -14,6 +14,142 @@ Partial Class FrmPJSZ
     'Windows 窗体设计器所必需的
     Private components As System.ComponentModel.IContainer
 
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Me.tsbDel = New System.Windows.Forms.ToolStripButton
+        Me.tsbClose = New System.Windows.Forms.ToolStripButton
+        Me.tslZT = New System.Windows.Forms.ToolStripStatusLabel
+        Me.dgvTemp = New System.Windows.Forms.DataGridView
+        Me.tsbSave = New System.Windows.Forms.ToolStripButton
+        Me.dgvInfo = New System.Windows.Forms.DataGridView
+        Me.StatusStrip1 = New System.Windows.Forms.StatusStrip
+        Me.ToolStripStatusLabel1 = New System.Windows.Forms.ToolStripStatusLabel
+        Me.tsbNew = New System.Windows.Forms.ToolStripButton
+        Me.timeInfo = New System.Windows.Forms.Timer(Me.components)
+        Me.Tools = New System.Windows.Forms.ToolStrip
+        Me.cboLB_C = New System.Windows.Forms.ComboBox
+        Me.cboNJ_C = New System.Windows.Forms.ComboBox
+        Me.txtFocus = New System.Windows.Forms.TextBox
+        Me.tsbVideo = New System.Windows.Forms.ToolStripButton
+        CType(Me.dgvTemp, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dgvInfo, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.StatusStrip1.SuspendLayout()
+        Me.Tools.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'tsbDel
+        '
+        Me.tsbDel.Name = "tsbDel"
+        Me.tsbDel.Text = "删除"
+        '
+        'tsbClose
+        '
+        Me.tsbClose.Name = "tsbClose"
+        Me.tsbClose.Text = "关闭"
+        '
+        'tslZT
+        '
+        Me.tslZT.Name = "tslZT"
+        Me.tslZT.Text = "就绪"
+        '
+        'dgvTemp
+        '
+        Me.dgvTemp.Visible = False
+        Me.dgvTemp.Location = New System.Drawing.Point(12, 60)
+        Me.dgvTemp.Size = New System.Drawing.Size(100, 50)
+        Me.dgvTemp.Name = "dgvTemp"
+        Me.dgvTemp.AllowUserToAddRows = False
+        Me.dgvTemp.RowTemplate.Height = 23
+        '
+        'tsbSave
+        '
+        Me.tsbSave.Name = "tsbSave"
+        Me.tsbSave.Text = "保存"
+        '
+        'dgvInfo
+        '
+        Me.dgvInfo.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.dgvInfo.AllowUserToDeleteRows = False
+        Me.dgvInfo.Name = "dgvInfo"
+        Me.dgvInfo.AllowUserToAddRows = False
+        Me.dgvInfo.RowTemplate.Height = 23
+        '
+        'StatusStrip1
+        '
+        Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripStatusLabel1, Me.tslZT})
+        Me.StatusStrip1.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.StatusStrip1.Name = "StatusStrip1"
+        '
+        'ToolStripStatusLabel1
+        '
+        Me.ToolStripStatusLabel1.Name = "ToolStripStatusLabel1"
+        Me.ToolStripStatusLabel1.Text = "状态："
+        '
+        'tsbNew
+        '
+        Me.tsbNew.Name = "tsbNew"
+        Me.tsbNew.Text = "新建"
+        '
+        'timeInfo
+        '
+        '
+        'Tools
+        '
+        Me.Tools.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsbNew, Me.tsbSave, Me.tsbDel, Me.tsbVideo, Me.tsbClose})
+        Me.Tools.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Tools.Name = "Tools"
+        '
+        'cboLB_C
+        '
+        Me.cboLB_C.Location = New System.Drawing.Point(12, 12)
+        Me.cboLB_C.Size = New System.Drawing.Size(120, 21)
+        Me.cboLB_C.Visible = False
+        Me.cboLB_C.Name = "cboLB_C"
+        '
+        'cboNJ_C
+        '
+        Me.cboNJ_C.Location = New System.Drawing.Point(140, 12)
+        Me.cboNJ_C.Size = New System.Drawing.Size(120, 21)
+        Me.cboNJ_C.Visible = False
+        Me.cboNJ_C.Name = "cboNJ_C"
+        '
+        'txtFocus
+        '
+        Me.txtFocus.Location = New System.Drawing.Point(-100, -100)
+        Me.txtFocus.Size = New System.Drawing.Size(120, 21)
+        Me.txtFocus.Name = "txtFocus"
+        '
+        'tsbVideo
+        '
+        Me.tsbVideo.Name = "tsbVideo"
+        Me.tsbVideo.Text = "操作视频"
+        '
+        'FrmPJSZ
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(700, 500)
+        Me.Controls.Add(Me.dgvTemp)
+        Me.Controls.Add(Me.dgvInfo)
+        Me.Controls.Add(Me.txtFocus)
+        Me.Controls.Add(Me.cboNJ_C)
+        Me.Controls.Add(Me.cboLB_C)
+        Me.Controls.Add(Me.Tools)
+        Me.Controls.Add(Me.StatusStrip1)
+        Me.Name = "FrmPJSZ"
+        Me.Text = "评价设置"
+        CType(Me.dgvTemp, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dgvInfo, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.StatusStrip1.ResumeLayout(False)
+        Me.StatusStrip1.PerformLayout()
+        Me.Tools.ResumeLayout(False)
+        Me.Tools.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
     Friend WithEvents tsbDel As System.Windows.Forms.ToolStripButton
     Friend WithEvents tsbClose As System.Windows.Forms.ToolStripButton
     Friend WithEvents tslZT As System.Windows.Forms.ToolStripStatusLabel

@@ -6,7 +6,7 @@ Public Class FrmPJSZ
     Private dtInfo As DataTable
     Private dtTemp As DataTable
     Private strValue As String
-    Private Sub tsbClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsbClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbClose.Click
         Me.Close()
     End Sub
 End Class

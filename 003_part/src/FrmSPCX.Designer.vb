@@ -14,6 +14,176 @@ Partial Class FrmSPCX
     'Windows 窗体设计器所必需的
     Private components As System.ComponentModel.IContainer
 
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Me.Label3 = New System.Windows.Forms.Label
+        Me.dtpEnd = New System.Windows.Forms.DateTimePicker
+        Me.Panel2 = New System.Windows.Forms.Panel
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.dtpBegin = New System.Windows.Forms.DateTimePicker
+        Me.btnAll = New System.Windows.Forms.Button
+        Me.btnClose = New System.Windows.Forms.Button
+        Me.btnCopy = New System.Windows.Forms.Button
+        Me.btnFind = New System.Windows.Forms.Button
+        Me.ToolStripStatusLabel1 = New System.Windows.Forms.ToolStripStatusLabel
+        Me.Label1 = New System.Windows.Forms.Label
+        Me.stsZT = New System.Windows.Forms.StatusStrip
+        Me.tslZT = New System.Windows.Forms.ToolStripStatusLabel
+        Me.Panel1 = New System.Windows.Forms.Panel
+        Me.dgvInfo = New System.Windows.Forms.DataGridView
+        Me.btnVideo = New System.Windows.Forms.Button
+        Me.btnPrint = New System.Windows.Forms.Button
+        CType(Me.dgvInfo, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Panel2.SuspendLayout()
+        Me.stsZT.SuspendLayout()
+        Me.Panel1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'Label3
+        '
+        Me.Label3.Location = New System.Drawing.Point(218, 15)
+        Me.Label3.AutoSize = True
+        Me.Label3.Name = "Label3"
+        Me.Label3.Text = "结束日期："
+        '
+        'dtpEnd
+        '
+        Me.dtpEnd.Location = New System.Drawing.Point(296, 12)
+        Me.dtpEnd.Size = New System.Drawing.Size(120, 21)
+        Me.dtpEnd.Name = "dtpEnd"
+        '
+        'Panel2
+        '
+        Me.Panel2.Controls.Add(Me.Label2)
+        Me.Panel2.Controls.Add(Me.dtpBegin)
+        Me.Panel2.Controls.Add(Me.Label3)
+        Me.Panel2.Controls.Add(Me.dtpEnd)
+        Me.Panel2.Controls.Add(Me.btnFind)
+        Me.Panel2.Controls.Add(Me.btnAll)
+        Me.Panel2.Controls.Add(Me.btnCopy)
+        Me.Panel2.Controls.Add(Me.btnPrint)
+        Me.Panel2.Controls.Add(Me.btnVideo)
+        Me.Panel2.Controls.Add(Me.btnClose)
+        Me.Panel2.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel2.Size = New System.Drawing.Size(900, 82)
+        Me.Panel2.Name = "Panel2"
+        '
+        'Label2
+        '
+        Me.Label2.Location = New System.Drawing.Point(12, 15)
+        Me.Label2.AutoSize = True
+        Me.Label2.Name = "Label2"
+        Me.Label2.Text = "开始日期："
+        '
+        'dtpBegin
+        '
+        Me.dtpBegin.Location = New System.Drawing.Point(90, 12)
+        Me.dtpBegin.Size = New System.Drawing.Size(120, 21)
+        Me.dtpBegin.Name = "dtpBegin"
+        '
+        'btnAll
+        '
+        Me.btnAll.Location = New System.Drawing.Point(507, 12)
+        Me.btnAll.Size = New System.Drawing.Size(75, 23)
+        Me.btnAll.Name = "btnAll"
+        Me.btnAll.Text = "全部"
+        '
+        'btnClose
+        '
+        Me.btnClose.Location = New System.Drawing.Point(178, 42)
+        Me.btnClose.Size = New System.Drawing.Size(75, 23)
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Text = "关闭"
+        '
+        'btnCopy
+        '
+        Me.btnCopy.Location = New System.Drawing.Point(590, 12)
+        Me.btnCopy.Size = New System.Drawing.Size(75, 23)
+        Me.btnCopy.Name = "btnCopy"
+        Me.btnCopy.Text = "复制"
+        '
+        'btnFind
+        '
+        Me.btnFind.Location = New System.Drawing.Point(424, 12)
+        Me.btnFind.Size = New System.Drawing.Size(75, 23)
+        Me.btnFind.Name = "btnFind"
+        Me.btnFind.Text = "查询"
+        '
+        'ToolStripStatusLabel1
+        '
+        Me.ToolStripStatusLabel1.Name = "ToolStripStatusLabel1"
+        Me.ToolStripStatusLabel1.Text = "状态："
+        '
+        'Label1
+        '
+        Me.Label1.Location = New System.Drawing.Point(12, 15)
+        Me.Label1.AutoSize = True
+        Me.Label1.Name = "Label1"
+        Me.Label1.Text = "食谱查询"
+        '
+        'stsZT
+        '
+        Me.stsZT.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripStatusLabel1, Me.tslZT})
+        Me.stsZT.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.stsZT.Name = "stsZT"
+        '
+        'tslZT
+        '
+        Me.tslZT.Name = "tslZT"
+        Me.tslZT.Text = "就绪"
+        '
+        'Panel1
+        '
+        Me.Panel1.Controls.Add(Me.Label1)
+        Me.Panel1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel1.Size = New System.Drawing.Size(900, 52)
+        Me.Panel1.Name = "Panel1"
+        '
+        'dgvInfo
+        '
+        Me.dgvInfo.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.dgvInfo.Name = "dgvInfo"
+        Me.dgvInfo.AllowUserToAddRows = False
+        Me.dgvInfo.RowTemplate.Height = 23
+        '
+        'btnVideo
+        '
+        Me.btnVideo.Location = New System.Drawing.Point(95, 42)
+        Me.btnVideo.Size = New System.Drawing.Size(75, 23)
+        Me.btnVideo.Name = "btnVideo"
+        Me.btnVideo.Text = "操作视频"
+        '
+        'btnPrint
+        '
+        Me.btnPrint.Location = New System.Drawing.Point(12, 42)
+        Me.btnPrint.Size = New System.Drawing.Size(75, 23)
+        Me.btnPrint.Name = "btnPrint"
+        Me.btnPrint.Text = "打印"
+        '
+        'FrmSPCX
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(900, 600)
+        Me.Controls.Add(Me.dgvInfo)
+        Me.Controls.Add(Me.Panel2)
+        Me.Controls.Add(Me.Panel1)
+        Me.Controls.Add(Me.stsZT)
+        Me.Name = "FrmSPCX"
+        Me.Text = "食谱查询"
+        CType(Me.dgvInfo, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Panel2.ResumeLayout(False)
+        Me.Panel2.PerformLayout()
+        Me.stsZT.ResumeLayout(False)
+        Me.stsZT.PerformLayout()
+        Me.Panel1.ResumeLayout(False)
+        Me.Panel1.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents dtpEnd As System.Windows.Forms.DateTimePicker
     Friend WithEvents Panel2 As System.Windows.Forms.Panel

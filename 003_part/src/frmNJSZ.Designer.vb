@@ -5,6 +5,124 @@ Partial Class FrmNJSZ
     'Windows 窗体设计器所必需的
     Private components As System.ComponentModel.IContainer
 
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Me.Tools = New System.Windows.Forms.ToolStrip
+        Me.tsbNew = New System.Windows.Forms.ToolStripButton
+        Me.tsbSave = New System.Windows.Forms.ToolStripButton
+        Me.tsbDel = New System.Windows.Forms.ToolStripButton
+        Me.tsbClose = New System.Windows.Forms.ToolStripButton
+        Me.dgvInfo = New System.Windows.Forms.DataGridView
+        Me.tslZT = New System.Windows.Forms.ToolStripStatusLabel
+        Me.ToolStripStatusLabel1 = New System.Windows.Forms.ToolStripStatusLabel
+        Me.stsZT = New System.Windows.Forms.StatusStrip
+        Me.dgvTemp = New System.Windows.Forms.DataGridView
+        Me.timeInfo = New System.Windows.Forms.Timer(Me.components)
+        Me.txtFocus = New System.Windows.Forms.TextBox
+        Me.tsbVideo = New System.Windows.Forms.ToolStripButton
+        CType(Me.dgvInfo, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.dgvTemp, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Tools.SuspendLayout()
+        Me.stsZT.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'Tools
+        '
+        Me.Tools.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsbNew, Me.tsbSave, Me.tsbDel, Me.tsbVideo, Me.tsbClose})
+        Me.Tools.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Tools.Name = "Tools"
+        '
+        'tsbNew
+        '
+        Me.tsbNew.Name = "tsbNew"
+        Me.tsbNew.Text = "新建"
+        '
+        'tsbSave
+        '
+        Me.tsbSave.Name = "tsbSave"
+        Me.tsbSave.Text = "保存"
+        '
+        'tsbDel
+        '
+        Me.tsbDel.Name = "tsbDel"
+        Me.tsbDel.Text = "删除"
+        '
+        'tsbClose
+        '
+        Me.tsbClose.Name = "tsbClose"
+        Me.tsbClose.Text = "关闭"
+        '
+        'dgvInfo
+        '
+        Me.dgvInfo.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.dgvInfo.AllowUserToDeleteRows = False
+        Me.dgvInfo.Name = "dgvInfo"
+        Me.dgvInfo.AllowUserToAddRows = False
+        Me.dgvInfo.RowTemplate.Height = 23
+        '
+        'tslZT
+        '
+        Me.tslZT.Name = "tslZT"
+        Me.tslZT.Text = "就绪"
+        '
+        'ToolStripStatusLabel1
+        '
+        Me.ToolStripStatusLabel1.Name = "ToolStripStatusLabel1"
+        Me.ToolStripStatusLabel1.Text = "状态："
+        '
+        'stsZT
+        '
+        Me.stsZT.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripStatusLabel1, Me.tslZT})
+        Me.stsZT.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.stsZT.Name = "stsZT"
+        '
+        'dgvTemp
+        '
+        Me.dgvTemp.Visible = False
+        Me.dgvTemp.Location = New System.Drawing.Point(12, 60)
+        Me.dgvTemp.Size = New System.Drawing.Size(100, 50)
+        Me.dgvTemp.Name = "dgvTemp"
+        Me.dgvTemp.AllowUserToAddRows = False
+        Me.dgvTemp.RowTemplate.Height = 23
+        '
+        'timeInfo
+        '
+        '
+        'txtFocus
+        '
+        Me.txtFocus.Location = New System.Drawing.Point(-100, -100)
+        Me.txtFocus.Size = New System.Drawing.Size(120, 21)
+        Me.txtFocus.Name = "txtFocus"
+        '
+        'tsbVideo
+        '
+        Me.tsbVideo.Name = "tsbVideo"
+        Me.tsbVideo.Text = "操作视频"
+        '
+        'FrmNJSZ
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(700, 500)
+        Me.Controls.Add(Me.dgvInfo)
+        Me.Controls.Add(Me.dgvTemp)
+        Me.Controls.Add(Me.txtFocus)
+        Me.Controls.Add(Me.stsZT)
+        Me.Controls.Add(Me.Tools)
+        Me.Name = "FrmNJSZ"
+        Me.Text = "年级设置"
+        CType(Me.dgvInfo, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.dgvTemp, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Tools.ResumeLayout(False)
+        Me.Tools.PerformLayout()
+        Me.stsZT.ResumeLayout(False)
+        Me.stsZT.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
     Friend WithEvents Tools As System.Windows.Forms.ToolStrip
     Friend WithEvents tsbNew As System.Windows.Forms.ToolStripButton
     Friend WithEvents tsbSave As System.Windows.Forms.ToolStripButton
