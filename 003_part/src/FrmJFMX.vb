@@ -16,10 +16,10 @@ Public Class FrmJFMX
     Private dtVideo As DataTable
 
     ''' <summary>
-    ''' Has no Handles clause, so it runs only if attached elsewhere with AddHandler.
+    ''' 关闭窗体 (the close button's handler).
     ''' </summary>
     Private Sub FrmJFMX_FormClosed(ByVal sender As Object, _
-      ByVal e As System.EventArgs)
+      ByVal e As System.EventArgs) Handles btnClose.Click
         Close()
     End Sub
 

@@ -12,7 +12,7 @@ Public Class FrmSFCX
         Me.Close()
     End Sub
 
-    Private Sub dgvXM_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub dgvXM_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvXM.Leave
         dgvXM.Visible = False
     End Sub
 

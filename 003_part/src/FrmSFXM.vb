@@ -22,7 +22,7 @@ Public Class FrmSFXM
 
 #Region "datagridview 选择行事件 "
 
-    Private Sub dgvInfo_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs)
+    Private Sub dgvInfo_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvInfo.CellClick
 
     End Sub
 

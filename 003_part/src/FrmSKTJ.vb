@@ -3,7 +3,7 @@ Public Class FrmSKTJ
 
 #Region "关闭窗口"
     '关闭窗口
-    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click, tsmClose.Click
         ' Goes through Close rather than Dispose, so FormClosing handlers still run and can
         ' cancel.
         Me.Close()

@@ -14,6 +14,137 @@ Partial Class FrmSZCX
     'Windows 窗体设计器所必需的
     Private components As System.ComponentModel.IContainer
 
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Me.Panel2 = New System.Windows.Forms.Panel
+        Me.lblBT = New System.Windows.Forms.Label
+        Me.btnClose = New System.Windows.Forms.Button
+        Me.StatusStrip1 = New System.Windows.Forms.StatusStrip
+        Me.btnExcel = New System.Windows.Forms.Button
+        Me.btnFind = New System.Windows.Forms.Button
+        Me.dgvInfo = New System.Windows.Forms.DataGridView
+        Me.dtpEnd = New System.Windows.Forms.DateTimePicker
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.dtpBegin = New System.Windows.Forms.DateTimePicker
+        Me.Label1 = New System.Windows.Forms.Label
+        CType(Me.dgvInfo, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Panel2.SuspendLayout()
+        Me.StatusStrip1.SuspendLayout()
+        Me.GroupBox1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'Panel2
+        '
+        Me.Panel2.Controls.Add(Me.lblBT)
+        Me.Panel2.Controls.Add(Me.btnFind)
+        Me.Panel2.Controls.Add(Me.btnExcel)
+        Me.Panel2.Controls.Add(Me.btnClose)
+        Me.Panel2.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel2.Size = New System.Drawing.Size(900, 52)
+        Me.Panel2.Name = "Panel2"
+        '
+        'lblBT
+        '
+        Me.lblBT.Location = New System.Drawing.Point(12, 15)
+        Me.lblBT.AutoSize = True
+        Me.lblBT.Name = "lblBT"
+        Me.lblBT.Text = "收支查询"
+        '
+        'btnClose
+        '
+        Me.btnClose.Location = New System.Drawing.Point(256, 12)
+        Me.btnClose.Size = New System.Drawing.Size(75, 23)
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Text = "关闭"
+        '
+        'StatusStrip1
+        '
+        Me.StatusStrip1.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.StatusStrip1.Name = "StatusStrip1"
+        '
+        'btnExcel
+        '
+        Me.btnExcel.Location = New System.Drawing.Point(173, 12)
+        Me.btnExcel.Size = New System.Drawing.Size(75, 23)
+        Me.btnExcel.Name = "btnExcel"
+        Me.btnExcel.Text = "导出"
+        '
+        'btnFind
+        '
+        Me.btnFind.Location = New System.Drawing.Point(90, 12)
+        Me.btnFind.Size = New System.Drawing.Size(75, 23)
+        Me.btnFind.Name = "btnFind"
+        Me.btnFind.Text = "查询"
+        '
+        'dgvInfo
+        '
+        Me.dgvInfo.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.dgvInfo.Name = "dgvInfo"
+        Me.dgvInfo.AllowUserToAddRows = False
+        Me.dgvInfo.RowTemplate.Height = 23
+        '
+        'dtpEnd
+        '
+        Me.dtpEnd.Location = New System.Drawing.Point(296, 20)
+        Me.dtpEnd.Size = New System.Drawing.Size(120, 21)
+        Me.dtpEnd.Name = "dtpEnd"
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Controls.Add(Me.Label1)
+        Me.GroupBox1.Controls.Add(Me.dtpBegin)
+        Me.GroupBox1.Controls.Add(Me.Label2)
+        Me.GroupBox1.Controls.Add(Me.dtpEnd)
+        Me.GroupBox1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.GroupBox1.Size = New System.Drawing.Size(900, 60)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Text = "查询条件"
+        '
+        'Label2
+        '
+        Me.Label2.Location = New System.Drawing.Point(218, 23)
+        Me.Label2.AutoSize = True
+        Me.Label2.Name = "Label2"
+        Me.Label2.Text = "结束日期"
+        '
+        'dtpBegin
+        '
+        Me.dtpBegin.Location = New System.Drawing.Point(90, 20)
+        Me.dtpBegin.Size = New System.Drawing.Size(120, 21)
+        Me.dtpBegin.Name = "dtpBegin"
+        '
+        'Label1
+        '
+        Me.Label1.Location = New System.Drawing.Point(12, 23)
+        Me.Label1.AutoSize = True
+        Me.Label1.Name = "Label1"
+        Me.Label1.Text = "开始日期"
+        '
+        'FrmSZCX
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(900, 600)
+        Me.Controls.Add(Me.dgvInfo)
+        Me.Controls.Add(Me.StatusStrip1)
+        Me.Controls.Add(Me.GroupBox1)
+        Me.Controls.Add(Me.Panel2)
+        Me.Name = "FrmSZCX"
+        Me.Text = "收支查询"
+        CType(Me.dgvInfo, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Panel2.ResumeLayout(False)
+        Me.Panel2.PerformLayout()
+        Me.StatusStrip1.ResumeLayout(False)
+        Me.StatusStrip1.PerformLayout()
+        Me.GroupBox1.ResumeLayout(False)
+        Me.GroupBox1.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents lblBT As System.Windows.Forms.Label
     Friend WithEvents btnClose As System.Windows.Forms.Button
