@@ -12,9 +12,9 @@ Partial Public Class FrmPYPK
     Dim dtReport As DataTable
 
     ''' <summary>
-    ''' Fits the EventHandler signature but has no Handles clause, so it runs only once attached.
+    ''' 关闭按钮：关闭本窗体
     ''' </summary>
-    Private Sub CloseForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CloseForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbClose.Click
         Me.Close()
     End Sub
 

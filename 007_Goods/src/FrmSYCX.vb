@@ -11,7 +11,7 @@ Public Class FrmSYCX
     Dim DataTable_Bind As DataTable
     Private strReportName As String '打印所需的变量
     Private strSQL As String
-    Private Sub Close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbClose.Click
         Close()
     End Sub
 End Class

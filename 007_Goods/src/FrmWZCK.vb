@@ -29,4 +29,38 @@ Partial Public Class FrmWZCK
 
     End Sub
 
+    Private Sub FrmWZCK_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        mDatabase = New Database
+        '出库明细
+        mTable = New DataTable
+        mTable.Columns.Add("物资ID", GetType(Integer))
+        mTable.Columns.Add("名称", GetType(String))
+        mTable.Columns.Add("规格", GetType(String))
+        mTable.Columns.Add("单位", GetType(String))
+        mTable.Columns.Add("批号", GetType(String))
+        mTable.Columns.Add("数量", GetType(Decimal))
+        mTable.Columns.Add("单价", GetType(Decimal))
+        mTable.Columns.Add("金额", GetType(Decimal))
+        mView1 = New DataView(mTable)
+        dgvInfo.DataSource = mView1
+        dgvInfo.Columns("物资ID").Visible = False
+        Dim colDel As New DataGridViewButtonColumn
+        colDel.Name = "删除"
+        colDel.HeaderText = "删除"
+        colDel.Text = "删除"
+        colDel.UseColumnTextForButtonValue = True
+        dgvInfo.Columns.Add(colDel)
+    End Sub
+
+    '点击明细行的“删除”按钮：移去该行，重算合计
+    Private Sub O00O11O011O0(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim cell As DataGridViewCell = dgvInfo.CurrentCell
+        If cell IsNot Nothing AndAlso dgvInfo.Columns(cell.ColumnIndex).Name = "删除" Then
+            Dim drv As DataRowView = TryCast(dgvInfo.Rows(cell.RowIndex).DataBoundItem, DataRowView)
+            If drv IsNot Nothing Then drv.Delete()
+        End If
+        dblValue = Val(mTable.Compute("sum(金额)", "").ToString())
+        tslSum.Text = Format(dblValue, "0.00")
+    End Sub
+
 End Class

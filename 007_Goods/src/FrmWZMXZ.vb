@@ -12,7 +12,7 @@ Public Partial Class FrmWZMXZ
     ''' <summary>
     ''' Close raises FormClosing first, so a handler there can cancel closing the window.
     ''' </summary>
-    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Me.Close()
     End Sub
 End Class
