@@ -80,7 +80,10 @@ Public Class FrmJBCX
     End Sub
 
     Private Sub btnAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAll.Click
+        ' A data-bound ComboBox goes back to its first item on the first -1; the second one clears it.
         cboBJ.SelectedIndex = -1
+        cboBJ.SelectedIndex = -1
+        cboNJ.SelectedIndex = -1
         cboNJ.SelectedIndex = -1
         rdbXM.Checked = True
         txtXM.Text = ""
