@@ -147,6 +147,7 @@ Partial Class FrmSFGL
         Me.dgvInfo.AllowUserToDeleteRows = False
         Me.dgvInfo.BackgroundColor = System.Drawing.Color.WhiteSmoke
         Me.dgvInfo.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.dgvInfo.ContextMenuStrip = Me.cmsInfo
         Me.dgvInfo.CellBorderStyle = System.Windows.Forms.DataGridViewCellBorderStyle.Single
         Me.dgvInfo.Location = New System.Drawing.Point(16, 67)
         Me.dgvInfo.Name = "dgvInfo"
@@ -181,7 +182,7 @@ Partial Class FrmSFGL
         '
         'Toolsf
         '
-        Me.Toolsf.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsbSave_P, Me.ToolStripSeparator2, Me.tsbQuit_sf, Me.ToolStripLabel1, Me.cboSFFS})
+        Me.Toolsf.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsbSave_P, Me.ToolStripSeparator2, Me.tsbQuit_sf, Me.ToolStripLabel1, Me.cboSFFS, Me.ToolStripLabel3, Me.txtSS, Me.ToolStripLabel4, Me.txtYS})
         Me.Toolsf.Location = New System.Drawing.Point(4, 4)
         Me.Toolsf.Name = "Toolsf"
         Me.Toolsf.Size = New System.Drawing.Size(856, 25)
@@ -282,7 +283,7 @@ Partial Class FrmSFGL
         Me.lblMonth.AutoSize = True
         Me.lblMonth.Font = New System.Drawing.Font("宋体", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
         Me.lblMonth.ForeColor = System.Drawing.Color.Red
-        Me.lblMonth.Location = New System.Drawing.Point(735, 10)
+        Me.lblMonth.Location = New System.Drawing.Point(305, 10)
         Me.lblMonth.Name = "lblMonth"
         Me.lblMonth.Size = New System.Drawing.Size(71, 12)
         Me.lblMonth.TabIndex = 259
@@ -292,7 +293,7 @@ Partial Class FrmSFGL
         '
         Me.Label3.AutoSize = True
         Me.Label3.Font = New System.Drawing.Font("宋体", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.Label3.Location = New System.Drawing.Point(670, 10)
+        Me.Label3.Location = New System.Drawing.Point(240, 10)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(65, 12)
         Me.Label3.TabIndex = 256
@@ -301,8 +302,7 @@ Partial Class FrmSFGL
         'Panel1
         '
         Me.Panel1.Controls.Add(Me.grbBCJF)
-        Me.Panel1.Controls.Add(Me.dgvYE)
-        Me.Panel1.Controls.Add(Me.pnlYE)
+        Me.Panel1.Controls.Add(Me.Panel3)
         Me.Panel1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Panel1.Location = New System.Drawing.Point(3, 3)
         Me.Panel1.Name = "Panel1"
@@ -348,6 +348,7 @@ Partial Class FrmSFGL
         '
         Me.dgvQF.AllowUserToAddRows = False
         Me.dgvQF.AllowUserToDeleteRows = False
+        Me.dgvQF.ContextMenuStrip = Me.cmsQF
         Me.dgvQF.ClipboardCopyMode = System.Windows.Forms.DataGridViewClipboardCopyMode.EnableAlwaysIncludeHeaderText
         Me.dgvQF.Dock = System.Windows.Forms.DockStyle.Fill
         Me.dgvQF.Location = New System.Drawing.Point(3, 17)
@@ -373,6 +374,7 @@ Partial Class FrmSFGL
         '
         Me.dgvJFJL.AllowUserToAddRows = False
         Me.dgvJFJL.AllowUserToDeleteRows = False
+        Me.dgvJFJL.ContextMenuStrip = Me.cmsJFJL
         Me.dgvJFJL.ClipboardCopyMode = System.Windows.Forms.DataGridViewClipboardCopyMode.EnableAlwaysIncludeHeaderText
         Me.dgvJFJL.Dock = System.Windows.Forms.DockStyle.Fill
         Me.dgvJFJL.Location = New System.Drawing.Point(3, 17)
@@ -394,7 +396,7 @@ Partial Class FrmSFGL
         '
         'cmsQF
         '
-        Me.cmsQF.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsmBDDJ, Me.tsmClose_jl})
+        Me.cmsQF.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsmBJQF, Me.tsmMS, Me.ToolStripMenuItem3, Me.tsmClose_qf})
         Me.cmsQF.Name = "cmsQF"
         Me.cmsQF.Size = New System.Drawing.Size(133, 48)
         '
@@ -412,12 +414,13 @@ Partial Class FrmSFGL
         '
         'cmsJFJL
         '
+        Me.cmsJFJL.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsmBDDJ, Me.tsmClose_jl})
         Me.cmsJFJL.Name = "cmsJFJL"
         Me.cmsJFJL.Size = New System.Drawing.Size(61, 4)
         '
         'cmsInfo
         '
-        Me.cmsInfo.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsmAdd, Me.tsmDel, Me.ToolStripMenuItem1, Me.tsmClose})
+        Me.cmsInfo.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsmAdd, Me.tsmDel, Me.ToolStripMenuItem2, Me.tsmClear, Me.ToolStripMenuItem1, Me.tsmClose})
         Me.cmsInfo.Name = "cmsInfo"
         Me.cmsInfo.Size = New System.Drawing.Size(205, 76)
         '
@@ -549,7 +552,6 @@ Partial Class FrmSFGL
         'pnlJFJL
         '
         Me.pnlJFJL.Controls.Add(Me.btnVideo)
-        Me.pnlJFJL.Controls.Add(Me.Panel3)
         Me.pnlJFJL.Controls.Add(Me.btnClose)
         Me.pnlJFJL.Controls.Add(Me.Panel2)
         Me.pnlJFJL.Dock = System.Windows.Forms.DockStyle.Bottom
@@ -560,7 +562,7 @@ Partial Class FrmSFGL
         '
         'btnVideo
         '
-        Me.btnVideo.Location = New System.Drawing.Point(6, 303)
+        Me.btnVideo.Location = New System.Drawing.Point(6, 380)
         Me.btnVideo.Name = "btnVideo"
         Me.btnVideo.Size = New System.Drawing.Size(75, 23)
         Me.btnVideo.TabIndex = 19
@@ -587,7 +589,7 @@ Partial Class FrmSFGL
         'Panel3
         '
         Me.Panel3.Controls.Add(Me.pnlYE)
-        Me.Panel3.Dock = System.Windows.Forms.DockStyle.Left
+        Me.Panel3.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Panel3.Location = New System.Drawing.Point(2, 2)
         Me.Panel3.Name = "Panel3"
         Me.Panel3.Padding = New System.Windows.Forms.Padding(4)
@@ -625,7 +627,7 @@ Partial Class FrmSFGL
         '
         'btnClose
         '
-        Me.btnClose.Location = New System.Drawing.Point(301, 304)
+        Me.btnClose.Location = New System.Drawing.Point(301, 380)
         Me.btnClose.Name = "btnClose"
         Me.btnClose.Size = New System.Drawing.Size(75, 23)
         Me.btnClose.TabIndex = 265
@@ -674,10 +676,12 @@ Partial Class FrmSFGL
         Me.Panel2.Controls.Add(Me.Label3)
         Me.Panel2.Controls.Add(Me.Label1)
         Me.Panel2.Controls.Add(Me.lblMonth)
+        Me.Panel2.Controls.Add(Me.mthSXRQ)
+        Me.Panel2.Controls.Add(Me.mthJZRQ)
         Me.Panel2.Dock = System.Windows.Forms.DockStyle.Top
         Me.Panel2.Location = New System.Drawing.Point(0, 0)
         Me.Panel2.Name = "Panel2"
-        Me.Panel2.Size = New System.Drawing.Size(417, 333)
+        Me.Panel2.Size = New System.Drawing.Size(417, 376)
         Me.Panel2.TabIndex = 258
         '
         'txtBZ
@@ -703,10 +707,9 @@ Partial Class FrmSFGL
         Me.mthSXRQ.AllowDrop = True
         Me.mthSXRQ.AnnuallyBoldedDates = New Date(-1) {}
         Me.mthSXRQ.BoldedDates = New Date(-1) {}
-        Me.mthSXRQ.Dock = System.Windows.Forms.DockStyle.Fill
         Me.mthSXRQ.Font = New System.Drawing.Font("宋体", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
         Me.mthSXRQ.ForeColor = System.Drawing.Color.DarkGreen
-        Me.mthSXRQ.Location = New System.Drawing.Point(0, 0)
+        Me.mthSXRQ.Location = New System.Drawing.Point(7, 64)
         Me.mthSXRQ.MaxSelectionCount = 1
         Me.mthSXRQ.MonthlyBoldedDates = New Date(-1) {}
         Me.mthSXRQ.Name = "mthSXRQ"
@@ -721,10 +724,9 @@ Partial Class FrmSFGL
         Me.mthJZRQ.AllowDrop = True
         Me.mthJZRQ.AnnuallyBoldedDates = New Date(-1) {}
         Me.mthJZRQ.BoldedDates = New Date(-1) {}
-        Me.mthJZRQ.Dock = System.Windows.Forms.DockStyle.Fill
         Me.mthJZRQ.Font = New System.Drawing.Font("宋体", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
         Me.mthJZRQ.ForeColor = System.Drawing.Color.DarkGreen
-        Me.mthJZRQ.Location = New System.Drawing.Point(0, 0)
+        Me.mthJZRQ.Location = New System.Drawing.Point(212, 64)
         Me.mthJZRQ.MonthlyBoldedDates = New Date(-1) {}
         Me.mthJZRQ.Name = "mthJZRQ"
         Me.mthJZRQ.TabIndex = 0
@@ -733,8 +735,13 @@ Partial Class FrmSFGL
         '
         'FrmSFGL
         '
-        Me.ClientSize = New System.Drawing.Size(953, 684)
+        Me.ClientSize = New System.Drawing.Size(960, 710)
+        Me.Controls.Add(Me.Panel1)
+        Me.Controls.Add(Me.dgvTemp)
+        Me.Controls.Add(Me.pnlSF)
+        Me.Controls.Add(Me.Toolsf)
         Me.Name = "FrmSFGL"
+        Me.Text = "幼儿收费"
         Me.pnlYE.ResumeLayout(False)
         Me.pnlYE.PerformLayout()
         CType(Me.dgvInfo, System.ComponentModel.ISupportInitialize).EndInit()

@@ -48,13 +48,13 @@ Partial Public Class FrmSFGL
         ZalbeRa.Startup()
     End Sub
 
-    Private Sub StopInfoTimer(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub StopInfoTimer(ByVal sender As Object, ByVal e As System.EventArgs) Handles timeInfo.Tick
 
         timeInfo.Enabled = False
     End Sub
 
 
-    Private Sub CloseForm(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CloseForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Me.Close()
     End Sub
 
@@ -66,7 +66,7 @@ Partial Public Class FrmSFGL
     ''' pnlXM holds both the category toolbar and the item grid; hiding it keeps their rows and tick
     ''' state.
     ''' </summary>
-    Private Sub HideItemPanel(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HideItemPanel(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbCancel.Click
         pnlXM.Visible = False
 
     End Sub
@@ -75,7 +75,7 @@ Partial Public Class FrmSFGL
 
     End Sub
 
-    Private Sub CloseFormToo(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CloseFormToo(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmClose.Click
         Me.Close()
     End Sub
 End Class

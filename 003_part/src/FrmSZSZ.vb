@@ -7,11 +7,25 @@ Public Class FrmSZSZ
     Dim strCurrent As String
 
     ''' <summary>
-    ''' No Handles clause: this runs only when wired with AddHandler or called directly. Sender and
-    ''' e are ignored.
+    ''' Runs when the kind in cboSZ_C changes. Sender and e are ignored.
     ''' </summary>
-    Private Sub ReloadInfo(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ReloadInfo(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboSZ_C.SelectedIndexChanged
         LoadData()
+    End Sub
+
+    Private Sub FrmSZSZ_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        cboSZ_C.SelectedIndex = 0   ' 引发 ReloadInfo，列出收入项目
+    End Sub
+
+    ''' <summary>
+    ''' 列出 cboSZ_C 所选类别（收入或支出）的收支项目
+    ''' </summary>
+    Private Sub LoadData()
+        dt = New Database().GetTable("select ID, 名称, 备注 from 幼_收支项目 where 类别 = @lb order by ID", "@lb", cboSZ_C.Text)
+        dv = New DataView(dt)
+        dgvInfo.DataSource = dv
+        dgvInfo.Columns("ID").Visible = False
+        tslZT.Text = "共 " & dt.Rows.Count & " 项"
     End Sub
 
 #Region "删除"

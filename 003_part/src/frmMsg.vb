@@ -26,6 +26,33 @@ Public Class FrmMsg
         tdSaleq.Clear()
     End Sub
 
+    ''' <summary>
+    ''' 列出班级，所选班级的幼儿及父母电话进 tdSaleq（dgvInfo），短信进 td（dgvMsg）
+    ''' </summary>
+    Private Sub FrmMsg_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Shown
+        Dim db As New Database
+        For Each dr As DataRow In db.GetTable("select NAME from 幼_班级 order by ID").Rows
+            cboBJ.Items.Add(dr("NAME").ToString)
+        Next
+        If cboBJ.Items.Count > 0 Then cboBJ.SelectedIndex = 0 Else ShowName()
+        td = db.GetTable("select 手机, 姓名, 内容, 日期 from 幼_消息 order by 日期 desc")
+        dgvMsg.DataSource = td
+    End Sub
+
+    Private Sub cboBJ_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboBJ.SelectedIndexChanged
+        ShowName()
+    End Sub
+
+    ''' <summary>
+    ''' 所选班级的幼儿及父母电话
+    ''' </summary>
+    Private Sub ShowName()
+        tdSaleq = New Database().GetTable("select a.学号, a.姓名, a.父亲电话, a.母亲电话 from 幼_儿童 a join 幼_班级 b on a.班级ID = b.ID " _
+            & "where b.NAME = @bj order by a.学号", "@bj", cboBJ.Text)
+        dgvInfo.DataSource = tdSaleq
+        tslZT.Text = "共 " & tdSaleq.Rows.Count & " 名幼儿"
+    End Sub
+
     Private Sub btnTest_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTest.Click
 
 
