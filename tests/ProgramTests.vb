@@ -206,6 +206,10 @@ Public Class ProgramTests
             Assert.Equal(Not blnJG, s.ModuleJG)
             Assert.Equal(Not blnKQHS, s.ModuleKQHS)
             Assert.Equal(f.chkSP.Checked, s.ModuleSP)
+            Dim m As New FrmMain
+            m.Show()
+            Assert.Equal(s.ModuleJG, m.TabLeft.TabPages.Contains(m.TabJG))
+            m.Close()
             f.Close()
         Finally
             s.ModuleJG = blnJG

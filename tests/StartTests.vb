@@ -37,3 +37,45 @@ Public Class StartTests
         Assert.Equal("admin", Database.strUser)
     End Sub
 End Class
+
+Public Class DatabaseTests
+
+    <Fact()> _
+    Public Sub CreatingAnExistingDatabaseFails()
+        TestDb.Start()
+        Dialogs.Clear()
+        Dim f As New FrmCreatDb
+        f.Show()
+        f.btnBegin.PerformClick()
+        f.Close()
+        Program.LoadConn()
+        Assert.StartsWith("创建数据库失败", Dialogs.Messages.Single())
+    End Sub
+
+    ''' <summary>
+    ''' A user without the right to a form gets its action buttons disabled; with it, or as admin, they stay.
+    ''' </summary>
+    <Fact()> _
+    Public Sub RightsDisableActions()
+        TestDb.Start()
+        TestDb.Exec("delete from 系统_用户 where 用户名=@n", "@n", "权限测试")
+        TestDb.Exec("insert into 系统_用户 (用户名, 密码) values (@n, @p)", "@n", "权限测试", "@p", "1")
+        Dim id As String = CStr(TestDb.Table("select ID from 系统_用户 where 用户名=@n", "@n", "权限测试").Rows(0)(0))
+        Try
+            Database.strUser = "权限测试"
+            Database.strUserID = id
+            Dim f As New FrmJBCX
+            f.Show()
+            Assert.False(f.btnFind.Enabled)
+            Assert.True(f.btnClose.Enabled)
+            f.Close()
+            TestDb.Exec("insert into 系统_权限 (用户ID, 权限) values (@id, @qx)", "@id", id, "@qx", "FrmJBCX")
+            f = New FrmJBCX
+            f.Show()
+            Assert.True(f.btnFind.Enabled)
+            f.Close()
+        Finally
+            Database.strUser = "admin"
+        End Try
+    End Sub
+End Class
