@@ -6,14 +6,13 @@ Public Class StartTests
     <Fact()> _
     Public Sub StartShowsLogin()
         TestDb.Start()
-        Dim login As FrmLogin = Nothing
+        Dim users As Integer = -1
         Dialogs.OnForm = Sub(f)
-                             If TypeOf f Is FrmLogin Then login = CType(f, FrmLogin) : f.Close()
+                             If TypeOf f Is FrmLogin Then users = CType(f, FrmLogin).dgvInfo.Rows.Count : f.Close()
                          End Sub
         Program.Main()
         Dialogs.OnForm = Nothing
-        Assert.NotNull(login)
-        Assert.True(login.dgvInfo.Rows.Count >= 1)
+        Assert.True(users >= 1)
     End Sub
 
     <Fact()> _

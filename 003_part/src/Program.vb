@@ -17,11 +17,11 @@ Module Program
         If Not Database.TestConn(Database.sConn) Then
             Dim frmSet As New FrmDataSet
             frmSet.blnLogined = False
-            frmSet.ShowDialog()
+            Application.Run(frmSet)
             If Not Database.TestConn(Database.sConn) Then Return
         End If
         Dim frmLogin As New FrmLogin
-        frmLogin.ShowDialog()
+        Application.Run(frmLogin)
         If frmLogin.bResult Then Application.Run(New FrmMain)
     End Sub
 End Module
