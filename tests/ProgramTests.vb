@@ -206,6 +206,8 @@ Public Class ProgramTests
             Assert.Equal(Not blnJG, s.ModuleJG)
             Assert.Equal(Not blnKQHS, s.ModuleKQHS)
             Assert.Equal(f.chkSP.Checked, s.ModuleSP)
+            s.Reload()
+            Assert.Equal("KGDB", s.DataBase)
             Dim m As New FrmMain
             m.Show()
             Assert.Equal(s.ModuleJG, m.TabLeft.TabPages.Contains(m.TabJG))
