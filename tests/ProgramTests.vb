@@ -192,6 +192,31 @@ Public Class ProgramTests
         End Try
     End Sub
 
+    ''' <summary>The one school row: an empty name is refused, the first save inserts, the next updates, the next open shows it.</summary>
+    <Fact()> _
+    Public Sub SchoolSavedAndReadBack()
+        TestDb.Start()
+        TestDb.Exec("delete from 幼_学校")
+        Dialogs.Clear()
+        Dim f As New FrmSchool
+        f.Show()
+        f.btnSave.PerformClick()
+        Assert.Contains("名称不能为空！", Dialogs.Messages)
+        f.txtMC.Text = "阳光幼儿园"
+        f.txtDZ.Text = "一路"
+        f.txtDH.Text = "123"
+        f.txtBZ.Text = "备注"
+        f.btnSave.PerformClick()
+        f.txtDZ.Text = "二路"
+        f.btnSave.PerformClick()
+        f.Close()
+        Assert.Equal(1, TestDb.Table("select ID from 幼_学校").Rows.Count)
+        f = New FrmSchool
+        f.Show()
+        Assert.Equal({"阳光幼儿园", "二路", "123", "备注"}, {f.txtMC.Text, f.txtDZ.Text, f.txtDH.Text, f.txtBZ.Text})
+        f.Close()
+    End Sub
+
     <Fact()> _
     Public Sub ModuleSwitchesKeptInSettings()
         TestDb.Start()

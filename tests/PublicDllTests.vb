@@ -164,13 +164,25 @@ Public Class PublicDllTests
         f.Close()
     End Sub
 
-    ''' <summary>FrmBakUp and FrmReg open with their controls; FrmBakUp's close closes it.</summary>
+    ''' <summary>FrmBakUp refuses a missing folder and backs the database up into a chosen one; FrmReg opens.</summary>
     <Fact()> _
     Public Sub BackupAndRegisterOpen()
         TestDb.Start()
+        TestDb.Exec("insert into 系统_日志 (用户, 内容) values (N'admin', N'备份测试行')")
+        Dim strDir As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), "kgbak" & Guid.NewGuid().ToString("N"))
+        Dialogs.Clear()
         Dim b As New FrmBakUp
         b.Show()
-        Assert.True(b.txtPath.Visible AndAlso b.btnBakup.Visible)
+        b.txtPath.Text = strDir
+        b.btnBakup.PerformClick()
+        Assert.Contains("请选择存在的备份文件夹！", Dialogs.Messages)
+        System.IO.Directory.CreateDirectory(strDir)
+        b.btnBakup.PerformClick()
+        Dim strFile As String = System.IO.Directory.GetFiles(strDir, "*.bak").Single()
+        Assert.Contains(strFile, b.lblInfo.Text)
+        Dim bytes As String = System.Text.Encoding.UTF8.GetString(System.IO.File.ReadAllBytes(strFile))
+        Assert.Contains("备份测试行", bytes)
+        System.IO.Directory.Delete(strDir, True)
         b.btnClose.PerformClick()
         Assert.True(b.IsDisposed)
         Dim r As New FrmReg

@@ -9,6 +9,8 @@ CREATE TABLE 系统_权限 (ID int IDENTITY(1,1) PRIMARY KEY, 用户ID int NOT N
 GO
 
 -- 学校与儿童
+CREATE TABLE 幼_学校 (ID int IDENTITY(1,1) PRIMARY KEY, 名称 nvarchar(100) NOT NULL, 地址 nvarchar(200), 电话 nvarchar(30), 备注 nvarchar(500))
+GO
 CREATE TABLE 幼_班级 (ID int IDENTITY(1,1) PRIMARY KEY, NAME nvarchar(50) NOT NULL, 简称 nvarchar(50), XUENIAN nvarchar(20))
 GO
 CREATE TABLE 幼_儿童 (ID int IDENTITY(1,1) PRIMARY KEY, 学号 nvarchar(20), 姓名 nvarchar(50) NOT NULL, 性别 nvarchar(2), 出生日期 datetime, 班级ID int, 学年 nvarchar(20), 状态 nvarchar(20), 父亲电话 nvarchar(30), 母亲电话 nvarchar(30), 家庭住址 nvarchar(100), 入园日期 datetime)

@@ -2,7 +2,8 @@
 // 127.0.0.1 speaking just enough of the protocol for the program's System.Data.SqlClient. Every
 // statement is rewritten (SqlRewriter) and run on one SQLite file through Mono.Data.Sqlite; every
 // answer is computed by SQLite.  Usage: mono SqlServer.exe PORT DIR   (STANDIN_TRACE=1 logs SQL)
-// Each database is the file DIR/<name>.db; master always exists, CREATE DATABASE makes a new one.
+// Each database is the file DIR/<name>.db; master always exists, CREATE DATABASE makes a new one,
+// BACKUP DATABASE .. TO DISK copies one to a file.
 using System;
 using System.Collections.Generic;
 using System.IO;
@@ -255,6 +256,7 @@ namespace SqlServerStub
 
         static readonly Regex SetOption = new Regex(@"^SET\s+(\w+)\s+(ON|OFF)\s*$", I);
         static readonly Regex NoOp = new Regex(@"^(?:SET|USE|PRINT|DBCC)\b", I);
+        static readonly Regex Backup = new Regex(@"^\s*BACKUP\s+DATABASE\s+(?:(?<dbpar>@\w+)|\[?(?<db>[^\]\s]+)\]?)\s+TO\s+DISK\s*=\s*(?:N?'(?<path>(?:[^']|'')*)'|(?<pathpar>@\w+))\s*$", I);
         static readonly Regex Dml = new Regex(@"^\s*(insert|update|delete|replace)\b", I);
 
         void Statement(string stmt, Dictionary<string, object> pars, TokenWriter w, bool rpc, bool last)
@@ -278,12 +280,28 @@ namespace SqlServerStub
                 w.Done(done, more, 0, 0);
                 return;
             }
+            var backup = Backup.Match(stmt);
+            if (backup.Success)
+            {
+                string name = backup.Groups["db"].Success ? backup.Groups["db"].Value : (string)pars[backup.Groups["dbpar"].Value];
+                string target = backup.Groups["path"].Success ? backup.Groups["path"].Value.Replace("''", "'") : (string)pars[backup.Groups["pathpar"].Value];
+                string path = Path.Combine(dir, name + ".db");
+                if (!File.Exists(path)) throw new Exception($"Database '{name}' does not exist. Make sure that the name is entered correctly.");
+                File.Delete(target); // SQL Server appends to an existing file; SQLite's VACUUM INTO refuses one
+                using (var from = OpenDb(path))
+                using (var cmd = from.CreateCommand())
+                {
+                    cmd.CommandText = "VACUUM INTO @to"; // a consistent copy of the committed data
+                    cmd.Parameters.Add(new SqliteParameter("@to", target));
+                    cmd.ExecuteNonQuery();
+                }
+                w.Done(done, more, 0, 0);
+                return;
+            }
 
             string sql = SqlRewriter.Rewrite(stmt, name => IsText(name, pars));
             if (Trace) Console.Error.WriteLine($"T-SQL> {stmt}\n   =>  {sql}");
             if (fmtOnly && !Regex.IsMatch(sql, @"^\s*(select|with|pragma)\b", I)) { w.Done(done, more, 0, 0); return; }
-            var backup = Regex.Match(sql, @"^VACUUM INTO '(.*)'$");  // BACKUP DATABASE: SQL Server appends or overwrites, SQLite refuses
-            if (backup.Success) File.Delete(backup.Groups[1].Value.Replace("''", "'"));
             using (var cmd = db.CreateCommand())
             {
                 cmd.CommandText = sql;

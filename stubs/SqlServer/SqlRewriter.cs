@@ -90,7 +90,6 @@ namespace SqlServerStub
             (new Regex(@"^\s*truncate\s+table\b", I), "DELETE FROM"),
             (new Regex(@"^\s*delete\s+(?!from\b)", I), "DELETE FROM "),
             (new Regex(@"^\s*insert\s+(?!into\b)", I), "INSERT INTO "),
-            (new Regex(@"^\s*backup\s+database\s+\S+\s+to\s+disk\s*=\s*(\u0001\d+\u0002).*$", I | RegexOptions.Singleline), "VACUUM INTO $1"),
             (new Regex(@"^\s*begin\s+tran(?:saction)?\b.*$", I | RegexOptions.Singleline), "BEGIN IMMEDIATE"),
             (new Regex(@"^\s*commit(?:\s+(?:tran|transaction|work)\b.*)?$", I | RegexOptions.Singleline), "COMMIT"),
             (new Regex(@"^\s*rollback(?:\s+(?:tran|transaction|work)\b.*)?$", I | RegexOptions.Singleline), "ROLLBACK"),
