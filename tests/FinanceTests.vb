@@ -53,10 +53,13 @@ Public Class FinanceTests
         Assert.False(f.timeInfo.Enabled)
         f.btnClose.PerformClick()
         Assert.True(f.IsDisposed)
-        Dim f2 As New FrmSFGL
-        f2.Show()
-        f2.tsmClose.PerformClick()
-        Assert.True(f2.IsDisposed)
+        For Each close As Func(Of FrmSFGL, ToolStripItem) In New Func(Of FrmSFGL, ToolStripItem)() _
+                {Function(x) x.tsmClose, Function(x) x.tsbQuit_sf, Function(x) x.tsmClose_qf, Function(x) x.tsmClose_jl}
+            Dim f2 As New FrmSFGL
+            f2.Show()
+            close(f2).PerformClick()
+            Assert.True(f2.IsDisposed)
+        Next
     End Sub
 
     <Fact()> _

@@ -169,9 +169,12 @@ Public Class ProgramTests
         Try
             f.Show()
             Assert.Equal(3, f.dgvInfo.Rows.Count)
-            f.dgvInfo.CurrentCell = f.dgvInfo.Rows(1).Cells("标题")
-            GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance) _
-                .Invoke(f.dgvInfo, New Object() {New DataGridViewCellEventArgs(f.dgvInfo.Columns("标题").Index, 1)})
+            Dim edit As Action(Of Integer) = Sub(row)
+                                                 f.dgvInfo.CurrentCell = f.dgvInfo.Rows(row).Cells("标题")
+                                                 GetType(DataGridView).GetMethod("OnCellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance) _
+                                                     .Invoke(f.dgvInfo, New Object() {New DataGridViewCellEventArgs(f.dgvInfo.Columns("标题").Index, row)})
+                                             End Sub
+            edit(1)
             Assert.Equal("标题二", f.txtBT.Text)
             Assert.Equal("内容二", f.txtZW.Text)
             Assert.Equal("admin", f.cboSXR.Text)
@@ -183,6 +186,12 @@ Public Class ProgramTests
             f.txtBT.Text = " "
             f.btnSave.PerformClick()
             Assert.Contains("标题不能为空！", Dialogs.Messages)
+            edit(0)
+            f.btnCancel.PerformClick()
+            Assert.Equal("", f.txtBT.Text)
+            edit(0)
+            f.tsbAdd.PerformClick()
+            Assert.Equal("", f.txtZW.Text)
             f.txtBT.Text = "新日记"
             f.btnSave.PerformClick()
             Assert.Equal(4, f.dgvInfo.Rows.Count)

@@ -53,6 +53,7 @@ Public Class DatabaseTests
 
     ''' <summary>
     ''' A user without the right to a form gets its action buttons disabled; with it, or as admin, they stay.
+    ''' 切换用户 closes the windows that the previous user opened, so that they open under the new user's rights.
     ''' </summary>
     <Fact()> _
     Public Sub RightsDisableActions()
@@ -61,10 +62,23 @@ Public Class DatabaseTests
         TestDb.Exec("insert into 系统_用户 (用户名, 密码) values (@n, @p)", "@n", "权限测试", "@p", "1")
         Dim id As String = CStr(TestDb.Table("select ID from 系统_用户 where 用户名=@n", "@n", "权限测试").Rows(0)(0))
         Try
-            Database.strUser = "权限测试"
-            Database.strUserID = id
-            Dim f As New FrmJBCX
-            f.Show()
+            Database.strUser = "admin"
+            Dim m As New FrmMain
+            m.Show()
+            m.tsmJBCX.PerformClick()
+            Assert.True(m.MdiChildren.OfType(Of FrmJBCX)().Single().btnFind.Enabled)
+            Dialogs.OnForm = Sub(frm)
+                                 Dim login As FrmLogin = TryCast(frm, FrmLogin)
+                                 If login Is Nothing OrElse login.bResult Then Return
+                                 login.txtName.Text = "权限测试"
+                                 login.txtPwd.Text = "1"
+                                 login.btnOk.PerformClick()
+                             End Sub
+            m.tsbUser.PerformClick()
+            Dialogs.OnForm = Nothing
+            Assert.Empty(m.MdiChildren)
+            m.tsmJBCX.PerformClick()
+            Dim f As FrmJBCX = m.MdiChildren.OfType(Of FrmJBCX)().Single()
             Assert.False(f.btnFind.Enabled)
             Assert.True(f.btnClose.Enabled)
             f.Close()
@@ -73,7 +87,9 @@ Public Class DatabaseTests
             f.Show()
             Assert.True(f.btnFind.Enabled)
             f.Close()
+            m.Close()
         Finally
+            Dialogs.OnForm = Nothing
             Database.strUser = "admin"
         End Try
     End Sub

@@ -293,11 +293,16 @@ Partial Public Class FrmMain
     End Sub
 
     ''' <summary>
-    ''' 切换用户：重新登录，状态栏换成新用户
+    ''' 切换用户：重新登录，状态栏换成新用户；登录成功时关闭已打开的子窗体，使其按新用户的权限重新打开
     ''' </summary>
     Private Sub ToolAction9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbUser.Click
         Dim frmLogin As New FrmLogin
         frmLogin.ShowDialog()
+        If frmLogin.bResult Then
+            For Each frm As Form In Me.MdiChildren
+                frm.Close()
+            Next
+        End If
         ShowUser()
     End Sub
 

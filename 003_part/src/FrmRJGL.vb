@@ -80,5 +80,14 @@ Public Class FrmRJGL
         ShowList()
     End Sub
 
-
+    ''' <summary>
+    ''' 添加、取消：清空编辑栏（标题、内容、今天、当前用户），保存时新增一篇日记
+    ''' </summary>
+    Private Sub tsbAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbAdd.Click, btnCancel.Click
+        RowIndex = -1
+        txtBT.Text = ""
+        txtZW.Text = ""
+        dtpDate.Value = Date.Today
+        cboSXR.Text = Database.strUser
+    End Sub
 End Class

@@ -54,7 +54,7 @@ Partial Public Class FrmSFGL
     End Sub
 
 
-    Private Sub CloseForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnClose.Click
+    Private Sub CloseForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnClose.Click, tsbQuit_sf.Click
         Me.Close()
     End Sub
 
@@ -75,7 +75,7 @@ Partial Public Class FrmSFGL
 
     End Sub
 
-    Private Sub CloseFormToo(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmClose.Click
+    Private Sub CloseFormToo(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsmClose.Click, tsmClose_qf.Click, tsmClose_jl.Click
         Me.Close()
     End Sub
 End Class
