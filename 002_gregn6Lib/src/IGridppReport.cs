@@ -52,9 +52,9 @@ namespace gregn6Lib
         
         /// <summary>
         /// Starts the walk over controls; FindNextControl moves on from the position this call
-        /// sets. Its id, 216, is out of step with its neighbours, so keep it as it is.
+        /// sets. Its id, 206, sits between those of its neighbours.
         /// </summary>
-        [DispId(216)]
+        [DispId(206)]
         [return: MarshalAs(UnmanagedType.Interface)]
         IGRControl FindFirstControl();
         
