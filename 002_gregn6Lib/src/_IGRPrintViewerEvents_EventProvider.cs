@@ -1226,11 +1226,40 @@ namespace gregn6Lib
         }
 
         /// <summary>
-        /// Runs the instance's Finalize directly instead of waiting for garbage collection.
+        /// Unregisters every remaining sink helper and releases the connection point, returning
+        /// the provider to its initial state.
+        /// </summary>
+        private void ReleaseAllSinks()
+        {
+            Monitor.Enter(this);
+            try
+            {
+                if (this.m_ConnectionPoint != null)
+                {
+                    int count = this.m_aEventSinkHelpers.Count;
+                    for (int i = 0; i < count; i++)
+                    {
+                        _IGRPrintViewerEvents_SinkHelper helper = (_IGRPrintViewerEvents_SinkHelper) this.m_aEventSinkHelpers[i];
+                        this.m_ConnectionPoint.Unadvise(helper.m_dwCookie);
+                    }
+                    Marshal.ReleaseComObject(this.m_ConnectionPoint);
+                    this.m_ConnectionPoint = null;
+                    this.m_aEventSinkHelpers = null;
+                }
+            }
+            finally
+            {
+                Monitor.Exit(this);
+            }
+        }
+
+        /// <summary>
+        /// Unregisters all sinks and releases the connection point directly instead of waiting for
+        /// garbage collection.
         /// </summary>
         public void Dispose()
         {
-            this.Finalize();
+            this.ReleaseAllSinks();
             // Marks the object so the runtime does not call Finalize a second time when it is
             // collected.
             GC.SuppressFinalize(this);
