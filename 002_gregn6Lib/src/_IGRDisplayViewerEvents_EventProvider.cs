@@ -1629,11 +1629,11 @@ namespace gregn6Lib {
 		#region IDisposable Members
 
 		/// <summary>
-		/// Calls the class's Finalize method and then GC.SuppressFinalize, so the runtime does not
+		/// Releases every sink and then calls GC.SuppressFinalize, so the runtime does not
 		/// finalize this instance a second time after an explicit Dispose.
 		/// </summary>
 		public void Dispose() {
-			Finalize();
+			ReleaseAllSinks();
 			GC.SuppressFinalize(this);
 		}
 

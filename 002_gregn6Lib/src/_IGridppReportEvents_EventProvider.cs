@@ -2141,9 +2141,9 @@ namespace gregn6Lib
 		}
 		public void Dispose()
 		{
-			// Calls Finalize directly, then GC.SuppressFinalize so the runtime does not run this
+			// Releases every sink, then GC.SuppressFinalize so the runtime does not run this
 			// object's finalizer again later.
-			Finalize();
+			ReleaseAllSinks();
 			GC.SuppressFinalize(this);
 		}
 	}

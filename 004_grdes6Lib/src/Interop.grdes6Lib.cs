@@ -826,12 +826,12 @@ namespace grdes6Lib
         }
 
         /// <summary>
-        /// Runs the finalizer logic directly, then suppresses finalization so the garbage collector
+        /// Releases every sink, then suppresses finalization so the garbage collector
         /// does not run it a second time.
         /// </summary>
         public void Dispose()
         {
-            Finalize();
+            ReleaseAllSinks();
             System.GC.SuppressFinalize(this);
         }
     }

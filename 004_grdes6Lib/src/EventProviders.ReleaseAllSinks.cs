@@ -1,10 +1,10 @@
-// Finalize() that the event providers' Dispose calls.
+// ReleaseAllSinks() that the event providers' Dispose calls.
 namespace grdes6Lib
 {
     internal sealed partial class _IGRDesignerEvents_EventProvider
     {
         // Called by Dispose: unadvises every sink still connected and releases the connection point.
-        private void Finalize()
+        private void ReleaseAllSinks()
         {
             lock (this)
             {
