@@ -32,24 +32,24 @@ Public Class FrmJGGZ
     ''' runs.
     ''' </summary>
     Private Sub OnAction(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbNew.Click, tsbSave.Click, tsbDel.Click
-        Ol011()
+        ShowGZ()
     End Sub
 
     Private Sub OnCancel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbCancel.Click
-        Ol011()
+        ShowGZ()
     End Sub
 
     Private Sub OnCopy(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbCopy.Click
-        Ol011()
+        ShowGZ()
     End Sub
 
     Private Sub OnFind(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbFind.Click
-        Ol011()
+        ShowGZ()
 
     End Sub
 
     Private Sub OnEdit(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbEdit.Click
-        Ol011()
+        ShowGZ()
 
     End Sub
 
@@ -59,13 +59,13 @@ Public Class FrmJGGZ
             cboBM.Items.Add(dr("部门").ToString)
         Next
         cboBM.SelectedIndex = 0
-        Ol011()
+        ShowGZ()
     End Sub
 
     ''' <summary>
     ''' 列出 cboBM 所选部门、姓名以 tstName 开头的教工工资
     ''' </summary>
-    Private Sub Ol011()
+    Private Sub ShowGZ()
         Dim strBM As String = cboBM.Text
         If strBM = "全部" Then strBM = ""
         dtInfo = New Database().GetTable("select a.ID, b.工号, b.姓名, b.部门, a.日期, a.基本工资, a.补贴, a.奖金, a.其他, a.扣除, a.合计, a.备注 " _

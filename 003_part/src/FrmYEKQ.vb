@@ -29,13 +29,13 @@ Partial Public Class FrmYEKQ
     End Sub
 
     Private Sub FrmYEKQ_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Call OOl010()
+        Call FillCondition()
     End Sub
 
     ''' <summary>
     ''' 填充班级树、年份列表和所选班级、年份的幼儿考勤
     ''' </summary>
-    Private Sub OOl010()
+    Private Sub FillCondition()
         Dim db As New Database
         blnFlag = True   ' 填充时不随选择刷新表格
         cboYear.Items.Clear()

@@ -25,7 +25,7 @@ Partial Public Class FrmWZCK
     Private Sub dgvInfo_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvInfo.CellContentClick
         ' Both arguments are Nothing, so the clicked row and column never reach the callee, and a
         ' content click in any cell triggers the same call.
-        O00O11O011O0(Nothing, Nothing)
+        DeleteMX(Nothing, Nothing)
 
     End Sub
 
@@ -53,7 +53,7 @@ Partial Public Class FrmWZCK
     End Sub
 
     '点击明细行的“删除”按钮：移去该行，重算合计
-    Private Sub O00O11O011O0(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DeleteMX(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim cell As DataGridViewCell = dgvInfo.CurrentCell
         If cell IsNot Nothing AndAlso dgvInfo.Columns(cell.ColumnIndex).Name = "删除" Then
             Dim drv As DataRowView = TryCast(dgvInfo.Rows(cell.RowIndex).DataBoundItem, DataRowView)
