@@ -1,5 +1,5 @@
 ''' <summary>
-''' Finance screens of issue 8: fee collection (view), bookkeeping audit, income and expense items,
+''' Finance screens: fee collection (view), bookkeeping audit, income and expense items,
 ''' staff pay, payment reminders and messages.
 ''' </summary>
 Public Class FinanceTests

@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' Program screens of issue 7: children, attendance, health checks, vaccinations, scores, journals,
+''' Program screens: children, attendance, health checks, vaccinations, scores, journals,
 ''' module switches, initialisation.
 ''' </summary>
 Public Class ProgramTests
