@@ -55,7 +55,7 @@ namespace gregn6Lib {
 			IConnectionPoint pCP = null;
 			Guid guid = new Guid(new byte[]  { 232,220,100,37,219,254,182,78,183,249,80,38,247,241,4,30 });
 			m_ConnectionPointContainer.FindConnectionPoint(ref guid, out pCP);
-			m_ConnectionPoint = (IConnectionPoint)pCP;
+			m_ConnectionPoint = pCP;
 			// Replacing the list here loses nothing, because the list is always null whenever the
 			// connection point is null; the calling add_ method appends the first helper right
 			// after this.

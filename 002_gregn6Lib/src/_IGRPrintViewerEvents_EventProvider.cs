@@ -53,7 +53,7 @@ namespace gregn6Lib
             this.m_ConnectionPointContainer.FindConnectionPoint(ref iid, out iConnectionPoint);
             // Assigned before the list is created: if the lookup threw, neither field has been
             // touched.
-            this.m_ConnectionPoint = (IConnectionPoint) iConnectionPoint;
+            this.m_ConnectionPoint = iConnectionPoint;
             // Replaces the list even if one existed. After a teardown both fields are null
             // together, so no live helpers are lost.
             this.m_aEventSinkHelpers = new ArrayList();

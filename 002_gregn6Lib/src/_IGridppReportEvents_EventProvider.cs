@@ -51,7 +51,7 @@ namespace gregn6Lib
 			// HRESULT into an exception. m_ConnectionPoint then stays null, so the next add tries
 			// the lookup again.
 			m_ConnectionPointContainer.FindConnectionPoint(ref riid, out point);
-			m_ConnectionPoint = (IConnectionPoint)point;
+			m_ConnectionPoint = point;
 			// Created only after the lookup succeeds, so a failed lookup leaves both fields as
 			// they were.
 			m_aEventSinkHelpers = new ArrayList();

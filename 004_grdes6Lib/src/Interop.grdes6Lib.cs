@@ -201,7 +201,7 @@ namespace grdes6Lib
             // If the designer has no connection point for that ID, the failure surfaces as an
             // exception, m_ConnectionPoint stays null, and a later add tries the lookup again.
             m_ConnectionPointContainer.FindConnectionPoint(ref tempGuid, out tempConnectionPoint);
-            m_ConnectionPoint = ((System.Runtime.InteropServices.ComTypes.IConnectionPoint)(tempConnectionPoint));
+            m_ConnectionPoint = tempConnectionPoint;
             // The list is created only here, so it exists exactly while a connection point is
             // held.
             m_aEventSinkHelpers = new System.Collections.ArrayList();
