@@ -24,7 +24,7 @@ Public Class FrmJGGZ
 
     Private Sub InputKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tstName.KeyPress
         ' Enter exits early and e.Handled stays unset, so no key is suppressed here.
-        If e.KeyChar = Chr(13) Then Exit Sub
+        If e.KeyChar = ControlChars.Cr Then Exit Sub
     End Sub
 
     ''' <summary>
