@@ -399,9 +399,9 @@ namespace gregn6Lib
         grctStackedColumn100Chart = 13,
         
         /// <summary>
-        /// grctStepBarChart = 4
+        /// grctStepBarChart = 14
         /// </summary>
-        grctStepBarChart = 4,
+        grctStepBarChart = 14,
     }
     
     /// <summary>

@@ -103,10 +103,6 @@ namespace gregn6Lib
         grcsBoth = 3
     }
 
-    /// <summary>
-    /// grctStepBarChart is 4, the same value as grctStackedBarChart, so reading the number back
-    /// cannot tell the two apart.
-    /// </summary>
     public enum tagGRChartType
     {
         grctBarChart = 1,
@@ -122,7 +118,7 @@ namespace gregn6Lib
         grctColumnChart = 11,
         grctStackedColumnChart = 12,
         grctStackedColumn100Chart = 13,
-        grctStepBarChart = 4
+        grctStepBarChart = 14
     }
 
     public enum tagGRCollateKind
